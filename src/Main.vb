@@ -1,0 +1,310 @@
+Imports System.IO
+Imports System.Text
+Imports System.Environment
+Imports System.Runtime.InteropServices.Marshal
+Imports System.Drawing.Printing
+Imports Microsoft.Win32
+Imports System.Math
+Imports System.Deployment.Application
+
+
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents onPult As System.Windows.Forms.DataGridViewCheckBoxColumn
+
+    Private Const errorRead As String = "error"
+
+    ''' <summary>
+    ''' Loads a Windows-1251 config file into configDateDevice section by section, checks the
+    ''' version, then fills the screen. Returns False on a blank path, a file with no section
+    ''' header, an IO error or a bad zone-name line. With onlyCheckVerRev it returns the version
+    ''' check result right after parsing.
+    ''' </summary>
+    Private Function ReadFileConf(ByVal pathToDisc As String, ByVal onlyCheckVerRev As Boolean) As Boolean
+        Dim RetTypeDevice As Integer
+        Dim RetText, lineRead, nameSection, ParameterName, ParameterValue, ParameterName2, ParameterValue2 As String
+        Dim lineNo As Integer = 0
+        Dim lineNoDet As Integer = 0
+        Dim lineNoSir As Integer = 0
+        Dim lineNoKeyChain As Integer = 0
+        Dim lineNoKey As Integer = 0
+        Dim lineNoPK As Integer = 0
+        Dim lineNoGSM As Integer = 0
+        Dim lineNoLine As Integer = 0
+        nameSection = ""
+
+        RetTypeDevice = 0
+
+        Dim i As Integer
+        Dim check As Boolean = True
+
+        Dim reply As Object = True
+
+        ' A path made only of spaces counts as empty.
+        If Trim(pathToDisc) = "" Then
+            MsgBox(" Не определен путь до прибора!", MsgBoxStyle.Critical, "")
+            Return False
+        End If
+        ' The dialog is not shown here; FileName only carries the path to the reader below.
+        OpenFileDialog1.InitialDirectory = pathToDisc
+        OpenFileDialog1.FileName = pathToDisc
+
+        ' Only IOException is caught; any other exception leaves this function and reaches the
+        ' caller.
+        Try
+            ' The section headers are Cyrillic, so the file must be read as code page 1251 or no
+            ' header will match.
+            Using ioFile As New StreamReader(OpenFileDialog1.FileName, System.Text.Encoding.GetEncoding(1251))
+                lineRead = ""
+                ' Lines before the first known header are skipped. Reaching end of file before any
+                ' header leaves through Exit Function, which returns False.
+                While True
+                    lineRead = ioFile.ReadLine
+                    lineNo = lineNo + 1
+                    If lineRead Is Nothing Then
+                        MsgBox(" Внимание! Неверный формат входного файла!", MsgBoxStyle.Exclamation, "")
+                        Exit Function
+                    End If
+
+                    If (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
+                        nameSection = Trim(lineRead)
+                        Exit While
+                    End If
+                End While
+
+                ' Runs only after a header was found, so a file with no header leaves
+                ' configDateDevice as it was.
+                CreateStructConfigDateDevice(configDateDevice)
+
+                ' Each Case reads exactly one line, which either switches nameSection or stores
+                ' one parameter; the loop ends through Exit While.
+                While lineRead IsNot Nothing
+                    Select Case nameSection
+                        Case "**** Конфигурация GSM модуля ****"
+                            lineRead = ioFile.ReadLine
+
+                            ' For a String, = Nothing is also true for "", so a blank line stops
+                            ' reading just like end of file.
+                            If lineRead = Nothing Then Exit While
+
+                            ' Only the other headers switch the section; this section's own header
+                            ' would be handed to the parser as a parameter line.
+                            If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
+                                nameSection = lineRead
+                            Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
+                                lineNo = lineNo + 1
+                                lineNoGSM = lineNoGSM + 1
+                                ParameterName = ""
+                                ParameterValue = ""
+
+                                ParseReadLine(Trim(lineRead), ParameterName, ParameterValue)
+                                If SaveReadParGSMInArr(ParameterName, ParameterValue) <> 0 Then 'передаем обработку в другие процедуры
+                                End If
+                            End If
+
+                        Case "**** Конфигурация приемно-контрольного прибора ****"
+                            lineRead = ioFile.ReadLine
+
+                            If lineRead = Nothing Then Exit While
+
+                            If (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
+                                nameSection = lineRead
+                            Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
+                                lineNo = lineNo + 1
+                                lineNoPK = lineNoPK + 1
+                                ParameterName = ""
+                                ParameterValue = ""
+
+                                ParseReadLine(Trim(lineRead), ParameterName, ParameterValue)
+
+                                SaveReadParPKInArr(ParameterName, ParameterValue)
+
+                            End If
+
+                        Case "**** Конфигурация извещателей ****"
+                            ' Detectors, sirens and key fobs pass type 3 to the parser; TM keys
+                            ' pass 2.
+                            RetTypeDevice = 3
+                            lineRead = ioFile.ReadLine
+                            If lineRead = Nothing Then Exit While
+                            If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
+                                nameSection = lineRead
+                            Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
+                                lineNo = lineNo + 1
+                                lineNoDet = lineNoDet + 1
+                                ParameterName = ""
+                                ParameterValue = ""
+                                ParameterName2 = ""
+                                ParameterValue2 = ""
+                                RetText = ""
+                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, RetTypeDevice, RetText)
+                                ParseLine_Val_Val(ParameterValue, ParameterName2, ParameterValue2)
+
+                                ' Only the first three characters of the name are passed. CType
+                                ' throws InvalidCastException when RetText is not a number, and
+                                ' that exception is not caught here.
+                                If SaveReadParDetectorInArr(Mid(ParameterName, 1, 3), ParameterName2, ParameterValue2, lineNoDet, CType(RetText, Integer)) <> 0 Then
+                                End If
+                            End If
+
+                        Case "**** Конфигурация оповещателей ****"
+                            RetTypeDevice = 3
+                            lineRead = ioFile.ReadLine
+                            If lineRead = Nothing Then Exit While
+                            If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
+                                nameSection = lineRead
+                            Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
+                                lineNo = lineNo + 1
+                                lineNoSir = lineNoSir + 1
+                                ParameterName = ""
+                                ParameterValue = ""
+                                ParameterName2 = ""
+                                ParameterValue2 = ""
+                                RetText = ""
+                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, RetTypeDevice, RetText)
+                                ParseLine_Val_Val(ParameterValue, ParameterName2, ParameterValue2)
+
+                                If SaveReadParSirenInArr(Mid(ParameterName, 1, 3), ParameterName2, ParameterValue2, lineNoSir, CType(RetText, Integer)) <> 0 Then
+                                End If
+                            End If
+
+                        Case "**** Конфигурация брелков ****"
+                            RetTypeDevice = 3
+                            lineRead = ioFile.ReadLine
+                            If lineRead = Nothing Then Exit While
+                            If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
+                                nameSection = lineRead
+                            Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
+                                lineNo = lineNo + 1
+                                lineNoKeyChain = lineNoKeyChain + 1
+                                ParameterName = ""
+                                ParameterValue = ""
+                                ParameterName2 = ""
+                                ParameterValue2 = ""
+                                RetText = ""
+                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, RetTypeDevice, RetText)
+                                ParseLine_Val_Val(ParameterValue, ParameterName2, ParameterValue2)
+
+                                If SaveReadParKeychainInArr(Mid(ParameterName, 1, 3), ParameterName2, ParameterValue2, lineNoKeyChain, CType(RetText, Integer)) <> 0 Then
+                                End If
+                            End If
+
+                        Case "**** Конфигурация ключей ТМ ****"
+                            RetTypeDevice = 2
+                            lineRead = ioFile.ReadLine
+                            If lineRead = Nothing Then Exit While
+                            If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
+                                nameSection = lineRead
+                            Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
+                                lineNo = lineNo + 1
+                                lineNoKey = lineNoKey + 1
+                                ParameterName = ""
+                                ParameterValue = ""
+                                ParameterName2 = ""
+                                ParameterValue2 = ""
+                                RetText = ""
+                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, RetTypeDevice, RetText)
+                                ParseLine_Val_Val(ParameterValue, ParameterName2, ParameterValue2)
+
+                                ' Keys pass only the first two characters of the name.
+                                SaveReadParKeyInArr(Mid(ParameterName, 1, 2), ParameterName2, ParameterValue2, lineNoKey, CType(RetText, Integer))
+                            End If
+                        Case "**** Конфигурация имен зон ****"
+                            ' reply starts True, so every textSms is set to "0" once, on the first
+                            ' entry to the zone names section. Zones the file does not list keep
+                            ' "0", and a repeated section does not reset them.
+                            If reply Then 'обнулим массив
+                                For i = 0 To configDateDevice.sectionConfNameZone.Length - 1
+                                    configDateDevice.sectionConfNameZone(i).textSms = "0"
+                                Next
+                                reply = False
+                            End If
+                            lineRead = ioFile.ReadLine
+                            If lineRead = Nothing Then Exit While
+                            If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Then
+                                nameSection = lineRead
+                            Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
+                                lineNo = lineNo + 1
+                                lineNoLine = lineNoLine + 1
+                                ParameterName = ""
+                                ParameterValue = ""
+                                ParseReadLine(Trim(lineRead), ParameterName, ParameterValue)
+                                ' Only zone-name lines are checked for the error marker; reading
+                                ' stops at the first bad line.
+                                If (ParameterName = errorRead) Then 'Сообщение о ошибке в файле
+                                    MsgBox("Внимание! Неудачное прочтение данных. Ошибка в файле конфигурации. Возможно испорчен файл. Ошибочный параметр: '" & Trim(lineRead) & "'", MsgBoxStyle.Critical, "")
+                                    Return False
+                                Else
+                                    SaveReadParSMSInArr(ParameterName, ParameterValue)
+                                End If
+                            End If
+                    End Select
+                End While
+            End Using
+
+        Catch exc As IOException 'на случай выёма диска или еще чего
+            MsgBox(exc.ToString)
+            Return False
+        End Try
+
+        ' These eight values are passed as they are to checkVERAndREVConfig.
+        Dim buffComponentsScalt As Byte()
+        ReDim buffComponentsScalt(7)
+        buffComponentsScalt(0) = 1
+        buffComponentsScalt(1) = 2
+        buffComponentsScalt(2) = 1
+        buffComponentsScalt(3) = 2
+        buffComponentsScalt(4) = 1
+        buffComponentsScalt(5) = 2
+        buffComponentsScalt(6) = 2
+        buffComponentsScalt(7) = 1
+
+        Dim retValueStr As String
+        retValueStr = checkVERAndREVConfig(buffComponentsScalt)
+        ' A non-empty return is the mismatch text. The whole file has already been parsed into
+        ' configDateDevice by this point, in check-only mode too.
+        If retValueStr <> "" Then
+            check = False
+            MsgBox(retValueStr & " Смените программу (возможно требуется скачать новую версию с сайта НПП MIRAVIO) или прибор!", MsgBoxStyle.Critical, "")
+        End If
+        ' Check-only mode stops here, before onPult and the screen are touched.
+        If onlyCheckVerRev Then Return check
+
+        ' ReDim to -1 gives an empty array, so the loop below only ever appends.
+        ReDim configDateDevice.sectionGSM.onPult(-1)
+        Dim flagEmpty As Boolean = True
+        ' Each of the ten TEL rows whose columns 1 to 7 all hold "Z" has its index appended, in
+        ' row order. Example: if only rows 2 and 5 are all "Z", onPult becomes {2, 5}.
+        For i = 0 To 9
+            flagEmpty = True
+            For j As Integer = 0 To 6
+                If configDateDevice.sectionGSM.TEL(i, 1 + j) <> "Z" Then flagEmpty = False
+            Next j
+            If flagEmpty Then
+                ReDim Preserve configDateDevice.sectionGSM.onPult(configDateDevice.sectionGSM.onPult.Length)
+                configDateDevice.sectionGSM.onPult(configDateDevice.sectionGSM.onPult.Length - 1) = CType(i, Byte)
+            End If
+        Next i
+
+        wndSAVEtxt.Clear()
+        Dim retVal As Boolean
+        ' Each call overwrites retVal, so only the result of Show_TelCall is returned.
+        retVal = Show_SAVETXT_OnScreen()
+        retVal = Show_TextSMS_OnScreen()
+        retVal = Show_CtrlTemp()
+        retVal = Show_TelCall(False)
+
+        ' This message is shown whenever this point is reached, whatever the version check or the
+        ' Show calls returned.
+        MsgBox(" Конфигурация успешно прочитана из прибора! ", MsgBoxStyle.OkOnly, "")
+
+        ' Tooltips are built only when the table has rows.
+        If tableTel_GrpEvents.RowCount > 0 Then
+            createToolTipText()
+        End If
+
+        Return retVal
+    End Function
+
+End Class
