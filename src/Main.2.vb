@@ -247,7 +247,8 @@ Partial Public Class Main
             cntrI_Det = 0
         Next
         wndSAVEtxt.AppendText(Chr(13))
-
+        ' Chr(13) в конце строк: RichTextBox под Mono переводит строку только по vbLf
+        wndSAVEtxt.Text = wndSAVEtxt.Text.Replace(Chr(13), vbLf)
 
         Return True
     End Function
@@ -371,7 +372,7 @@ Partial Public Class Main
                 Else
                     If tableTel_GrpEvents.RowCount() < i + 1 Then
                         tableTel_GrpEvents.Rows.Add()
-                        tableTel_GrpEvents.Item(1, i).Value = i + 1
+                        tableTel_GrpEvents.Item(1, tmpIndxRowGrid).Value = i + 1
                     End If
                     ' Pult entries get no row, so tmpIndxRowGrid packs the remaining numbers into
                     ' consecutive rows. The number written here is replaced by the renumbering
@@ -391,9 +392,9 @@ Partial Public Class Main
                     tableTel_GrpEvents.Item(9, tmpIndxRowGrid).Value = configDateDevice.sectionGSM.TEL(i, 7)
                     tableTel_GrpEvents.Item(10, tmpIndxRowGrid).Value = configDateDevice.sectionGSM.TEL(i, 8)
                     If Trim(configDateDevice.sectionGSM.TEL(i, 9)) = "#" Then
-                        tableTel_GrpEvents.Item(11, i).Value = True
+                        tableTel_GrpEvents.Item(11, tmpIndxRowGrid).Value = True
                     Else
-                        tableTel_GrpEvents.Item(11, i).Value = False
+                        tableTel_GrpEvents.Item(11, tmpIndxRowGrid).Value = False
                     End If
                     ' Pult entries take no grid row, so i - j is this entry's grid row, equal to
                     ' tmpIndxRowGrid here.
@@ -544,6 +545,114 @@ Partial Public Class Main
                 Return -1
         End Select
         Return 0
+    End Function
+
+    Private Function SaveReadParGSMInArr(ByVal nameParam As String, ByVal valueParam As String) As Integer
+        Dim fields() As String = Split(valueParam, ",")
+        If nameParam Like "TEL#" Then
+            ' "TELn=номер,гр.1,...,гр.8,#": телефон n (0..9); у номера пульта все группы "Z"
+            For k As Integer = 0 To Math.Min(fields.Length, 10) - 1
+                configDateDevice.sectionGSM.TEL(CInt(Mid(nameParam, 4)), k) = Trim(fields(k))
+            Next
+            Return 0
+        End If
+        If nameParam Like "Z#" Then
+            ' "Zn=зона": зона телефона n ("-" - любая)
+            configDateDevice.sectionGSM.z0_9(CInt(Mid(nameParam, 2))) = Trim(valueParam)
+            Return 0
+        End If
+        Select Case nameParam
+            Case "PRIBOR"
+                configDateDevice.sectionGSM.PRIBOR = CInt(valueParam)
+            Case "UPRAV"
+                configDateDevice.sectionGSM.UPRAV = CBool(valueParam)
+            Case "PAROL"
+                configDateDevice.sectionGSM.PAROL = Trim(valueParam).ToCharArray()
+            Case "POVTOR"
+                configDateDevice.sectionGSM.POVTOR = CInt(valueParam)
+            Case "USSD"
+                configDateDevice.sectionGSM.USSD = Trim(valueParam).ToCharArray()
+            Case "U1", "U2", "U3"
+                ' "Un=вкл,мин,макс": зона температурного контроля n
+                Dim zone As StructThermZone
+                zone.enabledParam = CBool(fields(0))
+                zone.thermMin = CInt(fields(1))
+                zone.thermMax = CInt(fields(2))
+                Select Case nameParam
+                    Case "U1" : configDateDevice.sectionGSM.u1 = zone
+                    Case "U2" : configDateDevice.sectionGSM.u2 = zone
+                    Case "U3" : configDateDevice.sectionGSM.u3 = zone
+                End Select
+            Case Else
+                MsgBox(" Внимание! Параметр " + nameParam + " секции GSM, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+                Return -1
+        End Select
+        Return 0
+    End Function
+
+    Private Function SaveReadParSirenInArr(ByVal nameParam As String, ByVal valueParam1 As String, ByVal valueParam2 As String, _
+                   ByVal countParam As Integer, ByVal numParam As Integer) As Integer
+        ' "SIRn=вид,зона"
+        Select Case nameParam
+            Case "SIR"
+                ReDim Preserve configDateDevice.sectionSir(countParam - 1)
+                configDateDevice.sectionSir(countParam - 1).sirName = CByte(valueParam1)
+                configDateDevice.sectionSir(countParam - 1).numZone = valueParam2
+                configDateDevice.sectionSir(countParam - 1).numSIR = CStr(numParam)
+
+            Case Else
+                MsgBox(" Внимание! Параметр " + nameParam + " секции оповещателей, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+                Return -1
+        End Select
+        Return 0
+    End Function
+
+    Private Function SaveReadParKeychainInArr(ByVal nameParam As String, ByVal valueParam1 As String, ByVal valueParam2 As String, _
+                   ByVal countParam As Integer, ByVal numParam As Integer) As Integer
+        ' "REMn=вид,маска зон 1..16 (hex)"
+        Select Case nameParam
+            Case "REM"
+                ReDim Preserve configDateDevice.sectionKeychain(countParam - 1)
+                configDateDevice.sectionKeychain(countParam - 1).keychainName = CByte(valueParam1)
+                configDateDevice.sectionKeychain(countParam - 1).maskZon1_16 = valueParam2
+                configDateDevice.sectionKeychain(countParam - 1).numKeychain = CStr(numParam)
+
+            Case Else
+                MsgBox(" Внимание! Параметр " + nameParam + " секции брелков, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+                Return -1
+        End Select
+        Return 0
+    End Function
+
+    Private Function SaveReadParKeyInArr(ByVal nameParam As String, ByVal valueParam1 As String, ByVal valueParam2 As String, _
+                   ByVal countParam As Integer, ByVal numParam As Integer) As Integer
+        ' "TMn=код ключа,маска зон 1..16 (hex)"
+        Select Case nameParam
+            Case "TM"
+                ReDim Preserve configDateDevice.sectionKey(countParam - 1)
+                configDateDevice.sectionKey(countParam - 1).keyID = valueParam1
+                configDateDevice.sectionKey(countParam - 1).maskZon1_16 = valueParam2
+                configDateDevice.sectionKey(countParam - 1).numKey = CStr(numParam)
+
+            Case Else
+                MsgBox(" Внимание! Параметр " + nameParam + " секции ключей ТМ, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+                Return -1
+        End Select
+        Return 0
+    End Function
+
+    Private Function SaveReadParSMSInArr(ByVal nameParam As String, ByVal valueParam As String) As Integer
+        ' "ZONEn=текст смс (имя) зоны n"
+        If nameParam Like "ZONE#*" Then
+            For i As Integer = 0 To configDateDevice.sectionConfNameZone.Length - 1
+                If CStr(configDateDevice.sectionConfNameZone(i).numZone) = Mid(nameParam, 5) Then
+                    configDateDevice.sectionConfNameZone(i).textSms = valueParam
+                    Return 0
+                End If
+            Next
+        End If
+        MsgBox(" Внимание! Параметр " + nameParam + " секции имен зон, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+        Return -1
     End Function
 
 End Class

@@ -60,4 +60,5 @@ Partial Class Main
     Friend WithEvents Group8 As System.Windows.Forms.DataGridViewComboBoxColumn
     Friend WithEvents ProlongationTelCall As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents numZone As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents abonent As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

@@ -15,6 +15,28 @@ Partial Public Class Main
 
     Private Const errorRead As String = "error"
 
+    ' Номер последней зоны (зоны 0..15) и последнего бита маски зон, он же длина номера телефона
+    Private Const maxLengthTelefWDiv As Integer = 15
+    ' Границы ползунков температуры
+    Private Const maxTemp As Integer = 99
+    Private Const minTemp As Integer = -99
+    Private Const maxLenStr As Integer = 255
+
+    ' Число столбцов в строке текста конфигурации: основной вывод, ключи по зонам, брелки по зонам
+    Private param8inStr As Integer = 7
+    Private param5inStr As Integer = 19
+    Private paramInStrKC As Integer = 19
+
+    ' Виды устройств: (код, печатное имя); строка = номер вида - 1
+    Private ReadOnly codeSourceSensor(,) As String = { _
+        {"1", "ИК"}, {"2", "СМК"}, {"3", "Дымовой"}, {"4", "Тепловой"}, {"5", "Протечка"}, _
+        {"6", "Разбитие"}, {"7", "Сирена"}, {"8", "Брелок"}, {"9", "Кнопка"}}
+
+    ' Текст смс (имя) каждой зоны, индекс = номер зоны - 1
+    Private listTEXTSMSmy(maxLengthTelefWDiv) As String
+
+    Private configDateDevice As StructConfigDateDevice
+
     ''' <summary>
     ''' Loads a Windows-1251 config file into configDateDevice section by section, checks the
     ''' version, then fills the screen. Returns False on a blank path, a file with no section
@@ -306,5 +328,67 @@ Partial Public Class Main
 
         Return retVal
     End Function
+
+    ''' <summary>
+    ''' Корень диска прибора с разделителем в конце, или "" если прибор не подключён. Папка из
+    ''' настройки pathToDevice заменяет поиск; иначе прибор - съёмный диск с папкой CFG.
+    ''' </summary>
+    Friend Function getPathToDeviceVSPKGSM() As String
+        Dim root As String = My.Settings.pathToDevice
+        If Trim(root) = "" Then
+            root = ""
+            For Each drive As DriveInfo In DriveInfo.GetDrives()
+                If drive.DriveType = DriveType.Removable AndAlso drive.IsReady AndAlso Directory.Exists(Path.Combine(drive.RootDirectory.FullName, "CFG")) Then
+                    root = drive.RootDirectory.FullName
+                    Exit For
+                End If
+            Next
+        End If
+        If root = "" OrElse Not Directory.Exists(root) Then Return ""
+        If Not root.EndsWith(Path.DirectorySeparatorChar) Then root = root & Path.DirectorySeparatorChar
+        Return root
+    End Function
+
+    ''' <summary>
+    ''' Сверяет заголовок ПКП с тем, что поддерживает программа: buff(0) тип, buff(1) подтип,
+    ''' buff(2..3) наименьшая версия.ревизия ПО, buff(4..5) наименьшая версия.ревизия платы,
+    ''' buff(6..7) наибольшая версия.ревизия ПО. Возвращает "" или текст несоответствия.
+    ''' </summary>
+    Private Function checkVERAndREVConfig(ByVal buff As Byte()) As String
+        Dim head As StructHeadPK = configDateDevice.sectionPK.headPK
+        Dim soft As Integer = head.SVER * 256 + head.SREV
+        If head.TYPE <> buff(0) Or head.SUBTYPE <> buff(1) Then
+            Return "Тип прибора " & head.TYPE & "." & head.SUBTYPE & " не поддерживается программой (нужен " & buff(0) & "." & buff(1) & ")."
+        End If
+        If soft < buff(2) * 256 + buff(3) Or soft > buff(6) * 256 + buff(7) Then
+            Return "Версия ПО прибора " & head.SVER & "." & head.SREV & " не поддерживается программой (от " & buff(2) & "." & buff(3) & " до " & buff(6) & "." & buff(7) & ")."
+        End If
+        If head.HVER * 256 + head.HREV < buff(4) * 256 + buff(5) Then
+            Return "Версия платы прибора " & head.HVER & "." & head.HREV & " не поддерживается программой (от " & buff(4) & "." & buff(5) & ")."
+        End If
+        Return ""
+    End Function
+
+    ' Всплывающие подсказки ячеек групп: событие группы и способ передачи
+    Private Sub createToolTipText()
+        For Each row As DataGridViewRow In tableTel_GrpEvents.Rows
+            For col As Integer = 3 To 10
+                Dim how As String
+                Select Case Trim(CStr(row.Cells(col).Value))
+                    Case "S" : how = "SMS"
+                    Case "V" : how = "речевое сообщение"
+                    Case "W" : how = "SMS и речевое сообщение"
+                    Case Else : how = "сообщения не передаются"
+                End Select
+                row.Cells(col).ToolTipText = tableTel_GrpEvents.Columns(col).ToolTipText & ": " & how
+            Next
+        Next
+    End Sub
+
+    Private Sub btnReading_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReading.Click
+        Dim pathToFile As String = getPathToDeviceVSPKGSM()
+        If pathToFile <> "" Then pathToFile = pathToFile & "CFG\SAVE.TXT"
+        ReadFileConf(pathToFile, False)
+    End Sub
 
 End Class
