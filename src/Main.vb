@@ -388,7 +388,116 @@ Partial Public Class Main
     Private Sub btnReading_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReading.Click
         Dim pathToFile As String = getPathToDeviceVSPKGSM()
         If pathToFile <> "" Then pathToFile = pathToFile & "CFG\SAVE.TXT"
-        ReadFileConf(pathToFile, False)
+        If ReadFileConf(pathToFile, False) Then btnRecording.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Записывает конфигурацию в файл в формате, который читает ReadFileConf: телефоны, пульт,
+    ''' дополнительные параметры, температура и тексты смс - с экрана, остальное - из configDateDevice.
+    ''' </summary>
+    Private Sub WriteFileConf(ByVal pathToFile As String)
+        Using ioFile As New StreamWriter(pathToFile, False, System.Text.Encoding.GetEncoding(1251))
+            ioFile.NewLine = vbCrLf
+            With configDateDevice.sectionPK
+                ioFile.WriteLine("**** Конфигурация приемно-контрольного прибора ****")
+                ioFile.WriteLine("TYPE=" & .headPK.TYPE)
+                ioFile.WriteLine("SUBTYPE=" & .headPK.SUBTYPE)
+                ioFile.WriteLine("SVER=" & .headPK.SVER)
+                ioFile.WriteLine("SREV=" & .headPK.SREV)
+                ioFile.WriteLine("HVER=" & .headPK.HVER)
+                ioFile.WriteLine("HREV=" & .headPK.HREV)
+                ioFile.WriteLine("FREQ=" & .FREQ)
+                ioFile.WriteLine("INT=" & .INT)
+                ioFile.WriteLine("RELAY=" & If(.RELAY, "1", "0"))
+                ioFile.WriteLine("DELAY=" & If(.DELAY, "1", "0"))
+                ioFile.WriteLine("LIVE=" & .LIVE)
+                ioFile.WriteLine("ALERT=" & .ALERT)
+                ioFile.WriteLine("LACTRL=" & .LACTRL)
+            End With
+
+            ' Телефоны таблицы, за ними номера пульта (все группы "Z"), остальное - свободные места
+            ioFile.WriteLine("**** Конфигурация GSM модуля ****")
+            Dim zones As New List(Of String)
+            Dim cell As Object
+            For Each row As DataGridViewRow In tableTel_GrpEvents.Rows
+                cell = row.Cells(2).Value
+                Dim line As String = "TEL" & zones.Count & "=" & If(Trim(CStr(cell)) = "" Or Trim(CStr(cell)) = "-", "*", Trim(CStr(cell)))
+                For col As Integer = 3 To 10
+                    cell = row.Cells(col).Value
+                    line = line & "," & If(Trim(CStr(cell)) = "", "-", Trim(CStr(cell)))
+                Next
+                ioFile.WriteLine(line & "," & If(CBool(row.Cells(11).Value), "#", ""))
+                cell = row.Cells(12).Value
+                zones.Add(If(Trim(CStr(cell)) = "", "-", Trim(CStr(cell))))
+            Next
+            For Each pult As TextBox In New TextBox() {telForPult1, telForPult2}
+                If isVetta50GSM.Checked And Trim(pult.Text) <> "" And zones.Count < 10 Then
+                    ioFile.WriteLine("TEL" & zones.Count & "=" & Trim(pult.Text) & ",Z,Z,Z,Z,Z,Z,Z,Z,")
+                    zones.Add("-")
+                End If
+            Next
+            While zones.Count < 10
+                ioFile.WriteLine("TEL" & zones.Count & "=*,-,-,-,-,-,-,-,-,")
+                zones.Add("-")
+            End While
+            For i As Integer = 0 To 9
+                ioFile.WriteLine("Z" & i & "=" & zones(i))
+            Next
+            ioFile.WriteLine("PRIBOR=" & nud_NimDev.Value)
+            ioFile.WriteLine("UPRAV=" & If(yesInputRing.Checked, "1", "0"))
+            ioFile.WriteLine("PAROL=" & Trim(valuePassword.Text))
+            ioFile.WriteLine("POVTOR=" & (3 - valueRepeatRings.SelectedIndex))
+            ioFile.WriteLine("USSD=" & Trim(uSSD.Text))
+            ioFile.WriteLine("U1=" & If(isThermosensor1.Checked, "1", "0") & "," & tbZone1TmprCtrlMin.Value & "," & tbZone1TmprCtrlMax.Value)
+            ioFile.WriteLine("U2=" & If(isThermosensor2.Checked, "1", "0") & "," & tbZone2TmprCtrlMin.Value & "," & tbZone2TmprCtrlMax.Value)
+            ioFile.WriteLine("U3=" & If(isThermosensor3.Checked, "1", "0") & "," & tbZone3TmprCtrlMin.Value & "," & tbZone3TmprCtrlMax.Value)
+
+            ioFile.WriteLine("**** Конфигурация извещателей ****")
+            For Each det As StructDetect In configDateDevice.sectionDetect
+                ioFile.WriteLine("DET" & det.numDET & "=" & det.detName & "," & det.numZone)
+            Next
+            ioFile.WriteLine("**** Конфигурация оповещателей ****")
+            For Each sir As StructSir In configDateDevice.sectionSir
+                ioFile.WriteLine("SIR" & sir.numSIR & "=" & sir.sirName & "," & sir.numZone)
+            Next
+            ioFile.WriteLine("**** Конфигурация брелков ****")
+            For Each keychain As StructKeychain In configDateDevice.sectionKeychain
+                ioFile.WriteLine("REM" & keychain.numKeychain & "=" & keychain.keychainName & "," & keychain.maskZon1_16)
+            Next
+            ioFile.WriteLine("**** Конфигурация ключей ТМ ****")
+            For Each key As StructKey In configDateDevice.sectionKey
+                ioFile.WriteLine("TM" & key.numKey & "=" & key.keyID & "," & key.maskZon1_16)
+            Next
+            ' Зоны без имени ("0" после чтения) не пишутся
+            ioFile.WriteLine("**** Конфигурация имен зон ****")
+            For i As Integer = 0 To listTEXTSMSmy.Length - 1
+                If Trim(listTEXTSMSmy(i)) <> "" And Trim(listTEXTSMSmy(i)) <> "0" Then ioFile.WriteLine("ZONE" & (i + 1) & "=" & listTEXTSMSmy(i))
+            Next
+        End Using
+    End Sub
+
+    Private Sub btnRecording_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRecording.Click
+        Dim root As String = getPathToDeviceVSPKGSM()
+        If root = "" Then
+            MsgBox("Внимание! Прибор не подключён! Перед началом работы с прибором, подключите его.", vbCritical, "Внимание!")
+            Return
+        End If
+        ' Проверка версии перечитывает файл прибора в configDateDevice; изменения пользователя сохраняются
+        Dim edited As StructConfigDateDevice = configDateDevice
+        Dim suits As Boolean = ReadFileConf(root & "CFG\SAVE.TXT", True)
+        configDateDevice = edited
+        If Not suits Then Return
+
+        ' Прибор берёт новую конфигурацию из CFG\LOAD.TXT и после перезапуска сохраняет CFG\SAVE.TXT
+        File.Delete(root & "CFG\SAVE.TXT")
+        WriteFileConf(root & "CFG\LOAD.TXT")
+        Dim wait As New WaitRestartDevice()
+        wait.ShowDialog(Me)
+        If wait.resWork = 0 Then
+            ReadFileConf(root & "CFG\SAVE.TXT", False)
+        Else
+            MsgBox("Внимание! Прибор не сохранил новую конфигурацию. Проверьте подключение прибора и повторите запись.", vbCritical, "Внимание!")
+        End If
     End Sub
 
 End Class

@@ -11,6 +11,7 @@ Friend NotInheritable Class Panel
 
     Public ReadOnly Root As String
     Public ReadOnly Form As ConfigVectorGSM.Main
+    Private disposed As Boolean
 
     Public Sub New(Optional ByVal connected As Boolean = True)
         Root = Path.Combine(Path.GetTempPath(), "panel-" & Guid.NewGuid().ToString("N"))
@@ -40,17 +41,30 @@ Friend NotInheritable Class Panel
     End Function
 
     ''' <summary>Нажимает кнопку на её вкладке; окна сообщений закрывает и возвращает их тексты.</summary>
-    Public Function Press(ByVal name As String) As List(Of String)
+    Public Function Press(ByVal name As String, Optional ByVal onForm As Action(Of Form) = Nothing) As List(Of String)
         Dim button As Button = Find(Of Button)(name)
         Dim page As Control = button.Parent
         While page IsNot Nothing AndAlso Not TypeOf page Is TabPage
             page = page.Parent
         End While
         If page IsNot Nothing Then Find(Of TabControl)("tabControl").SelectedTab = CType(page, TabPage)
-        Return Answer(Sub() button.PerformClick())
+        Return Answer(Sub() button.PerformClick(), onForm)
     End Function
 
-    Public Shared Function Answer(ByVal action As Action) As List(Of String)
+    ''' <summary>Заменитель панели (stubs/panel) следит за её диском, пока не примет конфигурацию.</summary>
+    Public Sub StartStandIn()
+        PanelStandIn.PanelStandIn.RestartMs = 1500
+        Dim watcher As New Threading.Thread(Sub()
+                                                 Do Until disposed OrElse PanelStandIn.PanelStandIn.Work(Root)
+                                                     Threading.Thread.Sleep(100)
+                                                 Loop
+                                             End Sub)
+        watcher.IsBackground = True
+        watcher.Start()
+    End Sub
+
+    ''' <summary>Выполняет действие; окна сообщений закрывает, прочие окна отдаёт onForm.</summary>
+    Public Shared Function Answer(ByVal action As Action, Optional ByVal onForm As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
@@ -58,6 +72,8 @@ Friend NotInheritable Class Panel
                                        If f.GetType().Name = "MessageBoxForm" Then
                                            seen.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                                            f.Close()
+                                       ElseIf onForm IsNot Nothing Then
+                                           onForm(f)
                                        End If
                                    Next
                                End Sub
@@ -73,6 +89,7 @@ Friend NotInheritable Class Panel
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        disposed = True
         Form.Dispose()
         Directory.Delete(Root, True)
     End Sub
