@@ -88,4 +88,88 @@ Partial Public Class Main
         setMoveMode(False)
     End Sub
 
+    Private Sub setExtraParmEditing(ByVal isEdit As Boolean)
+        For Each ctrl As Control In New Control() {nud_NimDev, isVetta50GSM, telForPult1, telForPult2, yesInputRing, _
+                                                   valuePassword, valueRepeatPasswd, valueRepeatRings, uSSD}
+            ctrl.Enabled = isEdit
+        Next
+        okExtraParmDev.Enabled = isEdit
+        cancelExtraParmDev.Enabled = isEdit
+    End Sub
+
+    ' Дополнительные параметры из configDateDevice.sectionGSM на экран (как в Show_TelCall)
+    Private Sub showExtraParm()
+        With configDateDevice.sectionGSM
+            nud_NimDev.Value = .PRIBOR
+            yesInputRing.Checked = .UPRAV And .PAROL.Length > 0
+            valuePassword.Text = If(yesInputRing.Checked, New String(.PAROL), "")
+            valueRepeatPasswd.Text = valuePassword.Text
+            valueRepeatRings.SelectedIndex = 3 - .POVTOR
+            uSSD.Text = New String(.USSD)
+            Dim pult As New List(Of String)
+            For i As Integer = 0 To 9
+                If UCase(.TEL(i, 1)) = "Z" Then pult.Add(.TEL(i, 0))
+            Next
+            pult.AddRange({"", ""})
+            telForPult1.Text = pult(0)
+            telForPult2.Text = pult(1)
+            isVetta50GSM.Checked = pult(0) <> ""
+        End With
+    End Sub
+
+    Private Sub chgExtraParmDev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chgExtraParmDev.Click
+        setExtraParmEditing(True)
+    End Sub
+
+    Private Sub okExtraParmDev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles okExtraParmDev.Click
+        If valuePassword.Text <> valueRepeatPasswd.Text Then
+            MsgBox("Внимание! Пароль и его повтор не совпадают!", MsgBoxStyle.Exclamation, "")
+            Return
+        End If
+        With configDateDevice.sectionGSM
+            .PRIBOR = CInt(nud_NimDev.Value)
+            .UPRAV = yesInputRing.Checked
+            .PAROL = Trim(valuePassword.Text).ToCharArray()
+            .POVTOR = 3 - valueRepeatRings.SelectedIndex
+            .USSD = Trim(uSSD.Text).ToCharArray()
+            ' Номера пульта - телефоны со всеми группами "Z": старые места, затем свободные с конца
+            Dim pult As New List(Of String)
+            For Each tel As TextBox In New TextBox() {telForPult1, telForPult2}
+                If isVetta50GSM.Checked And Trim(tel.Text) <> "" Then pult.Add(Trim(tel.Text))
+            Next
+            For i As Integer = 0 To 9
+                If UCase(.TEL(i, 1)) = "Z" Then
+                    .TEL(i, 0) = "*"
+                    For j As Integer = 1 To 8 : .TEL(i, j) = "-" : Next
+                End If
+            Next
+            For i As Integer = 9 To 0 Step -1
+                If pult.Count > 0 AndAlso .TEL(i, 0) = "*" Then
+                    .TEL(i, 0) = pult(0)
+                    For j As Integer = 1 To 8 : .TEL(i, j) = "Z" : Next
+                    .TEL(i, 9) = ""
+                    pult.RemoveAt(0)
+                End If
+            Next
+        End With
+        setExtraParmEditing(False)
+    End Sub
+
+    Private Sub cancelExtraParmDev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelExtraParmDev.Click
+        showExtraParm()
+        setExtraParmEditing(False)
+    End Sub
+
+    Private Sub defaultExtraParmDev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles defaultExtraParmDev.Click
+        nud_NimDev.Value = 1
+        isVetta50GSM.Checked = False
+        telForPult1.Text = ""
+        telForPult2.Text = ""
+        yesInputRing.Checked = False
+        valuePassword.Text = ""
+        valueRepeatPasswd.Text = ""
+        valueRepeatRings.SelectedIndex = -1
+        uSSD.Text = ""
+    End Sub
+
 End Class

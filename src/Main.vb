@@ -417,29 +417,41 @@ Partial Public Class Main
 
             ' Телефоны таблицы, за ними номера пульта (все группы "Z"), остальное - свободные места
             ioFile.WriteLine("**** Конфигурация GSM модуля ****")
+            Dim tels As New List(Of String)
             Dim zones As New List(Of String)
             Dim cell As Object
             For Each row As DataGridViewRow In tableTel_GrpEvents.Rows
                 cell = row.Cells(2).Value
-                Dim line As String = "TEL" & zones.Count & "=" & If(Trim(CStr(cell)) = "" Or Trim(CStr(cell)) = "-", "*", Trim(CStr(cell)))
+                Dim line As String = If(Trim(CStr(cell)) = "" Or Trim(CStr(cell)) = "-", "*", Trim(CStr(cell)))
                 For col As Integer = 3 To 10
                     cell = row.Cells(col).Value
                     line = line & "," & If(Trim(CStr(cell)) = "", "-", Trim(CStr(cell)))
                 Next
-                ioFile.WriteLine(line & "," & If(CBool(row.Cells(11).Value), "#", ""))
+                tels.Add(line & "," & If(CBool(row.Cells(11).Value), "#", ""))
                 cell = row.Cells(12).Value
                 zones.Add(If(Trim(CStr(cell)) = "", "-", Trim(CStr(cell))))
             Next
             For Each pult As TextBox In New TextBox() {telForPult1, telForPult2}
-                If isVetta50GSM.Checked And Trim(pult.Text) <> "" And zones.Count < 10 Then
-                    ioFile.WriteLine("TEL" & zones.Count & "=" & Trim(pult.Text) & ",Z,Z,Z,Z,Z,Z,Z,Z,")
-                    zones.Add("-")
+                If isVetta50GSM.Checked And Trim(pult.Text) <> "" Then
+                    ' номер пульта занимает место свободной строки таблицы, как при чтении (delStrTelPult)
+                    Dim free As Integer = tels.FindLastIndex(Function(t) t.StartsWith("*,"))
+                    If tels.Count >= 10 And free >= 0 Then
+                        tels.RemoveAt(free)
+                        zones.RemoveAt(free)
+                    End If
+                    If tels.Count < 10 Then
+                        tels.Add(Trim(pult.Text) & ",Z,Z,Z,Z,Z,Z,Z,Z,")
+                        zones.Add("-")
+                    End If
                 End If
             Next
-            While zones.Count < 10
-                ioFile.WriteLine("TEL" & zones.Count & "=*,-,-,-,-,-,-,-,-,")
+            While tels.Count < 10
+                tels.Add("*,-,-,-,-,-,-,-,-,")
                 zones.Add("-")
             End While
+            For i As Integer = 0 To 9
+                ioFile.WriteLine("TEL" & i & "=" & tels(i))
+            Next
             For i As Integer = 0 To 9
                 ioFile.WriteLine("Z" & i & "=" & zones(i))
             Next
