@@ -172,4 +172,68 @@ Partial Public Class Main
         uSSD.Text = ""
     End Sub
 
+    ' Зона (1..3), к которой привязана термостабилизация
+    Private thermostabilizationZone As Integer = 1
+
+    Private Sub setTemprEditing(ByVal isEdit As Boolean)
+        gbZonaTemprCtrl.Enabled = isEdit
+        btnOk.Enabled = isEdit
+        btnCancel.Enabled = isEdit
+    End Sub
+
+    Private Sub btnChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChange.Click
+        setTemprEditing(True)
+    End Sub
+
+    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        With configDateDevice.sectionGSM
+            .u1.enabledParam = isThermosensor1.Checked
+            .u1.thermMin = tbZone1TmprCtrlMin.Value
+            .u1.thermMax = tbZone1TmprCtrlMax.Value
+            .u2.enabledParam = isThermosensor2.Checked
+            .u2.thermMin = tbZone2TmprCtrlMin.Value
+            .u2.thermMax = tbZone2TmprCtrlMax.Value
+            .u3.enabledParam = isThermosensor3.Checked
+            .u3.thermMin = tbZone3TmprCtrlMin.Value
+            .u3.thermMax = tbZone3TmprCtrlMax.Value
+        End With
+        Show_CtrlTemp()
+        setTemprEditing(False)
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Show_CtrlTemp()
+        setTemprEditing(False)
+    End Sub
+
+    Private Sub btnDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDefault.Click
+        For Each tb As TrackBar In New TrackBar() {tbZone1TmprCtrlMin, tbZone1TmprCtrlMax, tbZone2TmprCtrlMin, tbZone2TmprCtrlMax, tbZone3TmprCtrlMin, tbZone3TmprCtrlMax}
+            tb.Value = 0
+        Next
+        For Each lim As TextBox In New TextBox() {limMinTemp1, limMaxTemp1, limMinTemp2, limMaxTemp2, limMinTemp3, limMaxTemp3}
+            lim.Text = "0"
+        Next
+        isThermosensor1.Checked = False
+        isThermosensor2.Checked = False
+        isThermosensor3.Checked = False
+    End Sub
+
+    Private Sub rbPeggingZone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbPeggingZone1.Click, rbPeggingZone2.Click, rbPeggingZone3.Click
+        thermostabilizationZone = CInt(CType(sender, RadioButton).Text)
+    End Sub
+
+    ' Температура термостабилизации на shift градусов в границах ползунка
+    Private Sub shiftThermostabilization(ByVal shift As Integer)
+        tbZoneThermostabilization.Value = Math.Max(tbZoneThermostabilization.Minimum, Math.Min(tbZoneThermostabilization.Maximum, tbZoneThermostabilization.Value + shift))
+        thermostabilizationValue1.Text = CStr(tbZoneThermostabilization.Value)
+    End Sub
+
+    Private Sub temprUp1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles temprUp1.Click
+        shiftThermostabilization(1)
+    End Sub
+
+    Private Sub temprDown1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles temprDown1.Click
+        shiftThermostabilization(-1)
+    End Sub
+
 End Class
