@@ -236,4 +236,40 @@ Partial Public Class Main
         shiftThermostabilization(-1)
     End Sub
 
+    ' Формат времени на экране и в файле времени прибора CFG\TIME.TXT
+    Private Const timeFormat As String = "dd.MM.yyyy HH:mm:ss"
+
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Timer3.Interval = 1000
+        Timer3.Start()
+    End Sub
+
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+        lbCurrentTime.Text = Now.ToString(timeFormat)
+    End Sub
+
+    Private Sub okSMSTEXT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles okSMSTEXT.Click
+        Dim zone As Integer = CInt(numZoneSelect.Value)
+        listTEXTSMSmy(zone - 1) = newTextSMS.Text
+        ' До чтения конфигурации имён зон и текста конфигурации ещё нет
+        If configDateDevice.sectionConfNameZone Is Nothing Then Return
+        For i As Integer = 0 To configDateDevice.sectionConfNameZone.Length - 1
+            If configDateDevice.sectionConfNameZone(i).numZone = zone Then configDateDevice.sectionConfNameZone(i).textSms = newTextSMS.Text
+        Next
+        wndSAVEtxt.Clear()
+        Show_SAVETXT_OnScreen()
+    End Sub
+
+    Private Sub setTimeDevice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles setTimeDevice.Click
+        Dim root As String = getPathToDeviceVSPKGSM()
+        If root = "" Then
+            MsgBox("Внимание! Прибор не подключён! Перед началом работы с прибором, подключите его.", vbCritical, "Внимание!")
+            Return
+        End If
+        ' Прибор берёт время из CFG\TIME.TXT
+        Dim timeSet As String = Now.ToString(timeFormat)
+        IO.File.WriteAllText(root & "CFG\TIME.TXT", timeSet & vbCrLf, System.Text.Encoding.GetEncoding(1251))
+        lbTimeDevice.Text = timeSet
+    End Sub
+
 End Class
