@@ -272,4 +272,43 @@ Partial Public Class Main
         lbTimeDevice.Text = timeSet
     End Sub
 
+    ''' <summary>
+    ''' Журнал событий прибора (CFG\JOURNAL.TXT, кодовая страница 1251) в winJournEvent.
+    ''' </summary>
+    Private Function showJournal() As Boolean
+        Dim root As String = getPathToDeviceVSPKGSM()
+        If root = "" Then
+            MsgBox("Внимание! Прибор не подключён! Перед началом работы с прибором, подключите его.", vbCritical, "Внимание!")
+            Return False
+        End If
+        If Not IO.File.Exists(root & "CFG\JOURNAL.TXT") Then
+            MsgBox("Внимание! В приборе нет журнала событий!", MsgBoxStyle.Exclamation, "")
+            Return False
+        End If
+        winJournEvent.Text = IO.File.ReadAllText(root & "CFG\JOURNAL.TXT", System.Text.Encoding.GetEncoding(1251))
+        btnSaveJrnEvnt.Enabled = True
+        Return True
+    End Function
+
+    Private Sub btnRefreshJrnEvnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefreshJrnEvnt.Click
+        showJournal()
+    End Sub
+
+    Private Sub btnSaveJrnEvnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveJrnEvnt.Click
+        If SaveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            IO.File.WriteAllText(SaveFileDialog1.FileName, winJournEvent.Text, System.Text.Encoding.GetEncoding(1251))
+        End If
+    End Sub
+
+    Private Sub КопироватьToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles КопироватьToolStripMenuItem.Click
+        If winJournEvent.SelectedText <> "" Then Clipboard.SetText(winJournEvent.SelectedText)
+    End Sub
+
+    ' Щелчок по журналу выделяет событие (строку) под курсором
+    Private Sub winJournEvent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles winJournEvent.Click
+        If winJournEvent.SelectionLength > 0 Or winJournEvent.TextLength = 0 Then Return
+        Dim line As Integer = winJournEvent.GetLineFromCharIndex(winJournEvent.SelectionStart)
+        winJournEvent.Select(winJournEvent.GetFirstCharIndexFromLine(line), winJournEvent.Lines(line).Length)
+    End Sub
+
 End Class

@@ -388,7 +388,10 @@ Partial Public Class Main
     Private Sub btnReading_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReading.Click
         Dim pathToFile As String = getPathToDeviceVSPKGSM()
         If pathToFile <> "" Then pathToFile = pathToFile & "CFG\SAVE.TXT"
-        If ReadFileConf(pathToFile, False) Then btnRecording.Enabled = True
+        If ReadFileConf(pathToFile, False) Then
+            btnRecording.Enabled = True
+            If chbAutoShow.Checked Then showJournal()
+        End If
     End Sub
 
     ''' <summary>
