@@ -6,39 +6,39 @@ Partial Public Class Main
 
     Private Function Show_SAVETXT_OnScreen() As Boolean
         ' Вывести текст в поле wndSAVEtxt на экран
-        wndSAVEtxt.AppendText("Номер частотной литеры: " & configDateDevice.sectionPK.FREQ & Chr(13))
-        wndSAVEtxt.AppendText("Интервал передачи извещений охранных извещателей (в секундах): " & configDateDevice.sectionPK.INT & Chr(13))
+        wndSAVEtxt.AppendText("Номер частотной литеры: " & configDateDevice.sectionPK.FREQ & vbLf)
+        wndSAVEtxt.AppendText("Интервал передачи извещений охранных извещателей (в секундах): " & configDateDevice.sectionPK.INT & vbLf)
         wndSAVEtxt.AppendText("Параметр реле: ")
         If configDateDevice.sectionPK.RELAY = False Then
-            wndSAVEtxt.AppendText(" реле 1, реле 2, реле 3 управляются телефоном" & Chr(13))
+            wndSAVEtxt.AppendText(" реле 1, реле 2, реле 3 управляются телефоном" & vbLf)
         Else
-            wndSAVEtxt.AppendText(" реле 1, реле 2 управляются брелком, реле 3 – прибором (неисправность)" & Chr(13))
+            wndSAVEtxt.AppendText(" реле 1, реле 2 управляются брелком, реле 3 – прибором (неисправность)" & vbLf)
         End If
         wndSAVEtxt.AppendText("Параметр задержки на вход и выход: ")
         If configDateDevice.sectionPK.DELAY = False Then
-            wndSAVEtxt.AppendText(" задержка запрещена" & Chr(13))
+            wndSAVEtxt.AppendText(" задержка запрещена" & vbLf)
         Else
-            wndSAVEtxt.AppendText(" задержка разрешена" & Chr(13))
+            wndSAVEtxt.AppendText(" задержка разрешена" & vbLf)
         End If
         If configDateDevice.sectionPK.LIVE = 0 Then
-            wndSAVEtxt.AppendText("Cообщения «Прибор работает» не отправляются" & Chr(13))
+            wndSAVEtxt.AppendText("Cообщения «Прибор работает» не отправляются" & vbLf)
         Else
-            wndSAVEtxt.AppendText("Интервал отправки сообщений «Прибор работает» (в часах): " & configDateDevice.sectionPK.LIVE & Chr(13))
+            wndSAVEtxt.AppendText("Интервал отправки сообщений «Прибор работает» (в часах): " & configDateDevice.sectionPK.LIVE & vbLf)
         End If
         wndSAVEtxt.AppendText("Параметр времени оповещения при пожаре: ")
         If configDateDevice.sectionPK.ALERT = 0 Then
-            wndSAVEtxt.AppendText(" оповещение продолжается до нажатия кнопки «ЗВУК» или снятия зоны с охраны" & Chr(13))
+            wndSAVEtxt.AppendText(" оповещение продолжается до нажатия кнопки «ЗВУК» или снятия зоны с охраны" & vbLf)
         Else
-            wndSAVEtxt.AppendText(" оповещение продолжается 5 минут или до нажатия кнопки «ЗВУК» или снятия зоны с охраны" & Chr(13))
+            wndSAVEtxt.AppendText(" оповещение продолжается 5 минут или до нажатия кнопки «ЗВУК» или снятия зоны с охраны" & vbLf)
         End If
         wndSAVEtxt.AppendText("Параметр контроля линий оповещения: ")
         If configDateDevice.sectionPK.LACTRL = 0 Then
-            wndSAVEtxt.AppendText(" контроль линий оповещения запрещен" & Chr(13))
+            wndSAVEtxt.AppendText(" контроль линий оповещения запрещен" & vbLf)
         Else
-            wndSAVEtxt.AppendText(" контроль линий оповещения разрешен" & Chr(13))
+            wndSAVEtxt.AppendText(" контроль линий оповещения разрешен" & vbLf)
         End If
 
-        wndSAVEtxt.AppendText("--------------------------------------------------------------------------------------------------------------------------------" & Chr(13))
+        wndSAVEtxt.AppendText("--------------------------------------------------------------------------------------------------------------------------------" & vbLf)
         ' Определяем номера зон
 
         ' счетчик внутреннего цикла
@@ -75,7 +75,7 @@ Partial Public Class Main
                 End If
             Next
 
-            wndSAVEtxt.AppendText(": " & Chr(13))
+            wndSAVEtxt.AppendText(": " & vbLf)
             '............................................
             ' Извещатели
             strDet_ZoneN = ""
@@ -97,7 +97,7 @@ Partial Public Class Main
                         ' The line breaks after every param8inStr entries and is indented under
                         ' the first entry. The counter is reset before each list, so every list
                         ' counts its own rows.
-                        If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(Chr(13) + Chr(9) + Chr(9) + Chr(9) + "  ")
+                        If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
                     End If
                 Next
             End If
@@ -106,7 +106,7 @@ Partial Public Class Main
             cntrI_Det = 0
             strKeychain_ZoneN = ""
             If Not configDateDevice.sectionKeychain Is Nothing Then
-                wndSAVEtxt.AppendText(Chr(13) + Chr(9) + "  " & "Брелки:     ")
+                wndSAVEtxt.AppendText(vbLf + Chr(9) + "  " & "Брелки:     ")
                 For cntrI = 0 To configDateDevice.sectionKeychain.GetUpperBound(0)
                     ' исключаем конфликт с нумерацией наименования зоны
                     If ((1 << cntrI_Zone) And System.Convert.ToInt16(configDateDevice.sectionKeychain(cntrI).maskZon1_16, 16)) <> 0 Then
@@ -118,7 +118,7 @@ Partial Public Class Main
                         Next
                         wndSAVEtxt.AppendText(Chr(9))
                         cntrI_Det += 1
-                        If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(Chr(13) + Chr(9) + Chr(9) + Chr(9) + "  ")
+                        If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
                     End If
                 Next
             End If
@@ -127,7 +127,7 @@ Partial Public Class Main
             cntrI_Det = 0
             strKeyI_ZoneN = ""
             If configDateDevice.sectionKey.GetUpperBound(0) > 0 Then
-                wndSAVEtxt.AppendText(Chr(13) + Chr(9) + "  " & "Ключи: " & Chr(9) + "  ")
+                wndSAVEtxt.AppendText(vbLf + Chr(9) + "  " & "Ключи: " & Chr(9) + "  ")
             End If
             For cntrI = 0 To configDateDevice.sectionKey.GetUpperBound(0)
                 ' исключаем конфликт с нумерацией наименования зоны
@@ -140,15 +140,15 @@ Partial Public Class Main
                     Next
                     wndSAVEtxt.AppendText(Chr(9))
                     cntrI_Det += 1
-                    If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(Chr(13) + Chr(9) + Chr(9) + Chr(9) + "  ")
+                    If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
                 End If
             Next
 
-            wndSAVEtxt.AppendText(Chr(13))
+            wndSAVEtxt.AppendText(vbLf)
             ' The separator length follows the box width; a width of 900 gives 900 \ 9 + 10 = 110
             ' dashes.
             For k = 1 To wndSAVEtxt.Size.Width \ 9 + 10 : wndSAVEtxt.AppendText("-") : Next
-            wndSAVEtxt.AppendText(Chr(13))
+            wndSAVEtxt.AppendText(vbLf)
 
             ' The condition is tested after the increment, so zones 1 to maxLengthTelefWDiv + 1
             ' are printed.
@@ -160,7 +160,7 @@ Partial Public Class Main
         Dim strSirenN As String = ""
         ' Зона оповещения №17
         If Not configDateDevice.sectionSir Is Nothing Then
-            wndSAVEtxt.AppendText("Зона оповещения (№17): " & Chr(13))
+            wndSAVEtxt.AppendText("Зона оповещения (№17): " & vbLf)
             wndSAVEtxt.AppendText(Chr(9) + "  ")
             For s = 0 To configDateDevice.sectionSir.GetUpperBound(0)
                 ' Only sirens assigned to zone 17, the warning zone, are listed.
@@ -172,21 +172,21 @@ Partial Public Class Main
                     Next
                     wndSAVEtxt.AppendText(Chr(9))
                     cntrI_Det += 1
-                    If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(Chr(13) + Chr(9) + "  ")
+                    If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + "  ")
                 End If
             Next
         End If
 
-        wndSAVEtxt.AppendText(Chr(13))
+        wndSAVEtxt.AppendText(vbLf)
         For k = 1 To wndSAVEtxt.Size.Width \ 9 + 10 : wndSAVEtxt.AppendText("-") : Next
-        wndSAVEtxt.AppendText(Chr(13))
+        wndSAVEtxt.AppendText(vbLf)
 
 
         cntrI_Det = 0
         Dim strKeyN As String = ""
         ' ключи по зонам
         If configDateDevice.sectionKey.GetUpperBound(0) > 0 Then
-            wndSAVEtxt.AppendText(Chr(13) + Chr(9) + "  " & "Ключи по зонам: " + Chr(13) + Chr(13))
+            wndSAVEtxt.AppendText(vbLf + Chr(9) + "  " & "Ключи по зонам: " + vbLf + vbLf)
         End If
         ' счетчик ключей
         For s = 0 To configDateDevice.sectionKey.GetUpperBound(0)
@@ -205,22 +205,22 @@ Partial Public Class Main
                     cntrI_Det += 1
                     ' Key lines wrap after every param5inStr zones; cntrI_Det is reset after each
                     ' key.
-                    If cntrI_Det Mod param5inStr = 0 Then strKeyN = strKeyN + Chr(13) + Chr(9) + "  "
+                    If cntrI_Det Mod param5inStr = 0 Then strKeyN = strKeyN + vbLf + Chr(9) + "  "
                 End If
                 t += 1
             Loop While t <= maxLengthTelefWDiv
-            wndSAVEtxt.AppendText(strKeyN & Chr(13))
+            wndSAVEtxt.AppendText(strKeyN & vbLf)
             wndSAVEtxt.AppendText("   ")
             For u = 1 To wndSAVEtxt.Size.Width \ 10 : wndSAVEtxt.AppendText("-") : Next
-            wndSAVEtxt.AppendText(Chr(13))
+            wndSAVEtxt.AppendText(vbLf)
             cntrI_Det = 0
         Next
-        wndSAVEtxt.AppendText(Chr(13))
+        wndSAVEtxt.AppendText(vbLf)
 
         cntrI_Det = 0
         '  брелки по зонам
         If configDateDevice.sectionKeychain.GetUpperBound(0) > 0 Then
-            wndSAVEtxt.AppendText(Chr(13) + Chr(9) + "  " & "Брелки по зонам: " + Chr(13) + Chr(13))
+            wndSAVEtxt.AppendText(vbLf + Chr(9) + "  " & "Брелки по зонам: " + vbLf + vbLf)
         End If
         ' счетчик брелков
         For s = 0 To configDateDevice.sectionKeychain.GetUpperBound(0)
@@ -236,19 +236,17 @@ Partial Public Class Main
                     strKeyN = strKeyN + Chr(9)
                     cntrI_Det += 1
                     ' Keychain lines wrap after paramInStrKC zones.
-                    If cntrI_Det Mod paramInStrKC = 0 Then strKeyN = strKeyN + Chr(13) + Chr(9) + "  "
+                    If cntrI_Det Mod paramInStrKC = 0 Then strKeyN = strKeyN + vbLf + Chr(9) + "  "
                 End If
                 t += 1
             Loop While t <= maxLengthTelefWDiv
-            wndSAVEtxt.AppendText(strKeyN & Chr(13))
+            wndSAVEtxt.AppendText(strKeyN & vbLf)
             wndSAVEtxt.AppendText("   ")
             For u = 1 To wndSAVEtxt.Size.Width \ 10 : wndSAVEtxt.AppendText("-") : Next
-            wndSAVEtxt.AppendText(Chr(13))
+            wndSAVEtxt.AppendText(vbLf)
             cntrI_Det = 0
         Next
-        wndSAVEtxt.AppendText(Chr(13))
-        ' Chr(13) в конце строк: RichTextBox под Mono переводит строку только по vbLf
-        wndSAVEtxt.Text = wndSAVEtxt.Text.Replace(Chr(13), vbLf)
+        wndSAVEtxt.AppendText(vbLf)
 
         Return True
     End Function

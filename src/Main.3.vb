@@ -311,4 +311,32 @@ Partial Public Class Main
         winJournEvent.Select(winJournEvent.GetFirstCharIndexFromLine(line), winJournEvent.Lines(line).Length)
     End Sub
 
+    Private Sub exitPRO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitPRO.Click
+        Me.Close()
+    End Sub
+
+    Private Sub AboutPRO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutPRO.Click
+        MsgBox(My.Application.Info.Title & ", версия " & My.Application.Info.Version.ToString(), MsgBoxStyle.Information, "О программе")
+    End Sub
+
+    Private Sub setWindConf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles setWindConf.Click
+        Using setting As New setColInRowConf()
+            setting.numColInRow_.Value = param8inStr
+            setting.numColInRowKZ.Value = param5inStr
+            setting.numColInRowKCZ.Value = paramInStrKC
+            If setting.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Return
+            param8inStr = CInt(setting.numColInRow_.Value)
+            param5inStr = CInt(setting.numColInRowKZ.Value)
+            paramInStrKC = CInt(setting.numColInRowKCZ.Value)
+        End Using
+        ' Текст конфигурации перерисовывается, если она уже прочитана
+        If configDateDevice.sectionKey Is Nothing Then Return
+        wndSAVEtxt.Clear()
+        Show_SAVETXT_OnScreen()
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        If wndSAVEtxt.SelectedText <> "" Then Clipboard.SetText(wndSAVEtxt.SelectedText)
+    End Sub
+
 End Class
