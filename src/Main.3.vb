@@ -126,6 +126,11 @@ Partial Public Class Main
             MsgBox("Внимание! Пароль и его повтор не совпадают!", MsgBoxStyle.Exclamation, "")
             Return
         End If
+        ' До чтения конфигурации хранить параметры негде: их даст чтение
+        If configDateDevice.sectionGSM.TEL Is Nothing Then
+            setExtraParmEditing(False)
+            Return
+        End If
         With configDateDevice.sectionGSM
             .PRIBOR = CInt(nud_NimDev.Value)
             .UPRAV = yesInputRing.Checked
@@ -156,7 +161,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub cancelExtraParmDev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelExtraParmDev.Click
-        showExtraParm()
+        If configDateDevice.sectionGSM.TEL IsNot Nothing Then showExtraParm()
         setExtraParmEditing(False)
     End Sub
 
