@@ -266,11 +266,8 @@ Partial Public Class Main
     End Sub
 
     Private Sub setTimeDevice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles setTimeDevice.Click
-        Dim root As String = getPathToDeviceVSPKGSM()
-        If root = "" Then
-            MsgBox("Внимание! Прибор не подключён! Перед началом работы с прибором, подключите его.", vbCritical, "Внимание!")
-            Return
-        End If
+        Dim root As String = getPathToDeviceOrWarn()
+        If root = "" Then Return
         ' Прибор берёт время из CFG\TIME.TXT
         Dim timeSet As String = Now.ToString(timeFormat)
         IO.File.WriteAllText(root & "CFG\TIME.TXT", timeSet & vbCrLf, System.Text.Encoding.GetEncoding(1251))
@@ -281,11 +278,8 @@ Partial Public Class Main
     ''' Журнал событий прибора (CFG\JOURNAL.TXT, кодовая страница 1251) в winJournEvent.
     ''' </summary>
     Private Function showJournal() As Boolean
-        Dim root As String = getPathToDeviceVSPKGSM()
-        If root = "" Then
-            MsgBox("Внимание! Прибор не подключён! Перед началом работы с прибором, подключите его.", vbCritical, "Внимание!")
-            Return False
-        End If
+        Dim root As String = getPathToDeviceOrWarn()
+        If root = "" Then Return False
         If Not IO.File.Exists(root & "CFG\JOURNAL.TXT") Then
             MsgBox("Внимание! В приборе нет журнала событий!", MsgBoxStyle.Exclamation, "")
             Return False

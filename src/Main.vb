@@ -349,6 +349,13 @@ Partial Public Class Main
         Return root
     End Function
 
+    ' Корень диска прибора; без прибора - сообщение, как в WaitRestartDevice_Load, и ""
+    Private Function getPathToDeviceOrWarn() As String
+        Dim root As String = getPathToDeviceVSPKGSM()
+        If root = "" Then MsgBox("Внимание! Прибор не подключён! Перед началом работы с прибором, подключите его.", vbCritical, "Внимание!")
+        Return root
+    End Function
+
     ''' <summary>
     ''' Сверяет заголовок ПКП с тем, что поддерживает программа: buff(0) тип, buff(1) подтип,
     ''' buff(2..3) наименьшая версия.ревизия ПО, buff(4..5) наименьшая версия.ревизия платы,
@@ -492,11 +499,8 @@ Partial Public Class Main
     End Sub
 
     Private Sub btnRecording_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRecording.Click
-        Dim root As String = getPathToDeviceVSPKGSM()
-        If root = "" Then
-            MsgBox("Внимание! Прибор не подключён! Перед началом работы с прибором, подключите его.", vbCritical, "Внимание!")
-            Return
-        End If
+        Dim root As String = getPathToDeviceOrWarn()
+        If root = "" Then Return
         ' Проверка версии перечитывает файл прибора в configDateDevice; изменения пользователя сохраняются
         Dim edited As StructConfigDateDevice = configDateDevice
         Dim suits As Boolean = ReadFileConf(root & "CFG\SAVE.TXT", True)
