@@ -277,17 +277,16 @@ Partial Public Class Main
     ''' <summary>
     ''' Журнал событий прибора (CFG\JOURNAL.TXT, кодовая страница 1251) в winJournEvent.
     ''' </summary>
-    Private Function showJournal() As Boolean
+    Private Sub showJournal()
         Dim root As String = getPathToDeviceOrWarn()
-        If root = "" Then Return False
+        If root = "" Then Return
         If Not IO.File.Exists(root & "CFG\JOURNAL.TXT") Then
             MsgBox("Внимание! В приборе нет журнала событий!", MsgBoxStyle.Exclamation, "")
-            Return False
+            Return
         End If
         winJournEvent.Text = IO.File.ReadAllText(root & "CFG\JOURNAL.TXT", System.Text.Encoding.GetEncoding(1251))
         btnSaveJrnEvnt.Enabled = True
-        Return True
-    End Function
+    End Sub
 
     Private Sub btnRefreshJrnEvnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefreshJrnEvnt.Click
         showJournal()
