@@ -1472,6 +1472,7 @@ Partial Class Main
         '
         'tabControl
         '
+        Me.tabControl.Size = New System.Drawing.Size(1070, 600)
         Me.tabControl.Controls.Add(Me.MainTabPage)
         Me.tabControl.Controls.Add(Me.tpJrnEvnt)
         Me.tabControl.Controls.Add(Me.tpConfSys)
@@ -1483,7 +1484,6 @@ Partial Class Main
         Me.tabControl.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.tabControl.Name = "tabControl"
         Me.tabControl.SelectedIndex = 0
-        Me.tabControl.Size = New System.Drawing.Size(1070, 600)
         Me.tabControl.SizeMode = System.Windows.Forms.TabSizeMode.Fixed
         Me.tabControl.TabIndex = 1
         '
