@@ -126,7 +126,7 @@ Partial Public Class Main
             ' ключи
             cntrI_Det = 0
             strKeyI_ZoneN = ""
-            If configDateDevice.sectionKey.GetUpperBound(0) > 0 Then
+            If configDateDevice.sectionKey.GetUpperBound(0) >= 0 Then
                 wndSAVEtxt.AppendText(vbLf + Chr(9) + "  " & "Ключи: " & Chr(9) + "  ")
             End If
             For cntrI = 0 To configDateDevice.sectionKey.GetUpperBound(0)
@@ -185,7 +185,7 @@ Partial Public Class Main
         cntrI_Det = 0
         Dim strKeyN As String = ""
         ' ключи по зонам
-        If configDateDevice.sectionKey.GetUpperBound(0) > 0 Then
+        If configDateDevice.sectionKey.GetUpperBound(0) >= 0 Then
             wndSAVEtxt.AppendText(vbLf + Chr(9) + "  " & "Ключи по зонам: " + vbLf + vbLf)
         End If
         ' счетчик ключей
@@ -219,7 +219,7 @@ Partial Public Class Main
 
         cntrI_Det = 0
         '  брелки по зонам
-        If configDateDevice.sectionKeychain.GetUpperBound(0) > 0 Then
+        If configDateDevice.sectionKeychain.GetUpperBound(0) >= 0 Then
             wndSAVEtxt.AppendText(vbLf + Chr(9) + "  " & "Брелки по зонам: " + vbLf + vbLf)
         End If
         ' счетчик брелков
@@ -347,15 +347,15 @@ Partial Public Class Main
             ' text; with both filled, 8 of the 10 entries are read.
             MaxLengthInMass = MaxLengthInMass - tmString
         Else
-            ' Outside replace mode the pult fields are cleared, so only pult numbers from this
-            ' configuration appear.
+            ' Outside replace mode the pult fields and the table are cleared, so only numbers from
+            ' this configuration appear.
             telForPult1.Text = ""
             telForPult2.Text = ""
+            tableTel_GrpEvents.Rows.Clear()
         End If
         ' сюда пишем очередную тел строку
         tmpIndxRowGrid = 0
-        ' Any exception ends filling at that point and is dropped; the function returns True
-        ' either way.
+        ' Any exception ends filling at that point, is reported and returns False.
         Try
             For i = 0 To MaxLengthInMass - 1
                 ' Проверка на пульт
@@ -368,7 +368,7 @@ Partial Public Class Main
                     End Select
                     j += 1
                 Else
-                    If tableTel_GrpEvents.RowCount() < i + 1 Then
+                    If tableTel_GrpEvents.RowCount() < tmpIndxRowGrid + 1 Then
                         tableTel_GrpEvents.Rows.Add()
                         tableTel_GrpEvents.Item(1, tmpIndxRowGrid).Value = i + 1
                     End If
@@ -432,7 +432,8 @@ Partial Public Class Main
                 tableTel_GrpEvents(1, i - 1).Value = i
             Next
         Catch e As Exception
-
+            MsgBox(" Внимание! Некорректный телефон или параметр дозвона!!!", + MsgBoxStyle.Exclamation)
+            Return False
         End Try
 
 

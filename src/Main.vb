@@ -113,7 +113,7 @@ Partial Public Class Main
                             ' Only the other headers switch the section; this section's own header
                             ' would be handed to the parser as a parameter line.
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
-                                nameSection = lineRead
+                                nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
                                 lineNo = lineNo + 1
                                 lineNoGSM = lineNoGSM + 1
@@ -131,7 +131,7 @@ Partial Public Class Main
                             If lineRead = Nothing Then Exit While
 
                             If (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
-                                nameSection = lineRead
+                                nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
                                 lineNo = lineNo + 1
                                 lineNoPK = lineNoPK + 1
@@ -151,7 +151,7 @@ Partial Public Class Main
                             lineRead = ioFile.ReadLine
                             If lineRead = Nothing Then Exit While
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
-                                nameSection = lineRead
+                                nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
                                 lineNo = lineNo + 1
                                 lineNoDet = lineNoDet + 1
@@ -175,7 +175,7 @@ Partial Public Class Main
                             lineRead = ioFile.ReadLine
                             If lineRead = Nothing Then Exit While
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
-                                nameSection = lineRead
+                                nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
                                 lineNo = lineNo + 1
                                 lineNoSir = lineNoSir + 1
@@ -196,7 +196,7 @@ Partial Public Class Main
                             lineRead = ioFile.ReadLine
                             If lineRead = Nothing Then Exit While
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
-                                nameSection = lineRead
+                                nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
                                 lineNo = lineNo + 1
                                 lineNoKeyChain = lineNoKeyChain + 1
@@ -217,7 +217,7 @@ Partial Public Class Main
                             lineRead = ioFile.ReadLine
                             If lineRead = Nothing Then Exit While
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
-                                nameSection = lineRead
+                                nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
                                 lineNo = lineNo + 1
                                 lineNoKey = lineNoKey + 1
@@ -245,7 +245,7 @@ Partial Public Class Main
                             lineRead = ioFile.ReadLine
                             If lineRead = Nothing Then Exit While
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Then
-                                nameSection = lineRead
+                                nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
                                 lineNo = lineNo + 1
                                 lineNoLine = lineNoLine + 1
@@ -317,9 +317,9 @@ Partial Public Class Main
         retVal = Show_CtrlTemp()
         retVal = Show_TelCall(False)
 
-        ' This message is shown whenever this point is reached, whatever the version check or the
-        ' Show calls returned.
-        MsgBox(" Конфигурация успешно прочитана из прибора! ", MsgBoxStyle.OkOnly, "")
+        ' This message is shown whatever the version check returned, but not after Show_TelCall
+        ' reported a failure.
+        If retVal Then MsgBox(" Конфигурация успешно прочитана из прибора! ", MsgBoxStyle.OkOnly, "")
 
         ' Tooltips are built only when the table has rows.
         If tableTel_GrpEvents.RowCount > 0 Then

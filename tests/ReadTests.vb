@@ -41,6 +41,38 @@ Public Class ReadTests
     End Sub
 
     <Fact>
+    Public Sub HeadersWithSpacesAreReadAndANewReadReplacesTheTable()
+        ' Прочитать идёт в своём потоке: зависшее чтение не держит тесты
+        Dim failure As Exception = Nothing
+        Dim reading As New Threading.Thread(Sub()
+            Try
+                Using panel As New Panel()
+                    Dim good As String = File.ReadAllText(panel.SaveTxt, Text.Encoding.GetEncoding(1251))
+                    ' другой прибор: без пульта, все 10 телефонов
+                    panel.WriteSaveTxt(good.Replace("**** Конфигурация извещателей ****", " **** Конфигурация извещателей **** ") _
+                        .Replace("TEL2=+79120000099,Z,", "TEL2=+79120000022,S,").Replace("TEL9=*,", "TEL9=+79120000079,"))
+                    Assert.Equal({" Конфигурация успешно прочитана из прибора! "}, panel.Press("btnReading"))
+                    Assert.Contains("ИК №1", panel.Find(Of RichTextBox)("wndSAVEtxt").Text)
+                    Dim table = panel.Find(Of DataGridView)("tableTel_GrpEvents")
+                    Assert.Equal("+79120000079", table(2, 9).Value)
+
+                    panel.WriteSaveTxt(good)
+                    panel.Press("btnReading")
+                    Assert.Equal(9, table.RowCount)
+                    Assert.Equal("-", table(2, 8).Value)
+                End Using
+            Catch e As Exception
+                failure = e
+            End Try
+        End Sub)
+        reading.IsBackground = True
+        reading.SetApartmentState(Threading.ApartmentState.STA)
+        reading.Start()
+        Assert.True(reading.Join(30000), "Прочитать не закончилось")
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    <Fact>
     Public Sub WithNoPanelOnlyTheMessageIsShown()
         Using panel As New Panel(connected:=False)
             Assert.Equal({" Не определен путь до прибора!"}, panel.Press("btnReading"))
