@@ -881,7 +881,7 @@ Partial Class Main
         Me.btnCancelTelDev.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.btnCancelTelDev.Name = "btnCancelTelDev"
         Me.btnCancelTelDev.Size = New System.Drawing.Size(97, 55)
-        Me.btnCancelTelDev.TabIndex = maxTemp
+        Me.btnCancelTelDev.TabIndex = 99
         Me.btnCancelTelDev.Text = "Отменить"
         Me.btnCancelTelDev.UseVisualStyleBackColor = True
         '
@@ -1094,7 +1094,7 @@ Partial Class Main
         Me.nud_NimDev.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.nud_NimDev.Location = New System.Drawing.Point(261, 11)
         Me.nud_NimDev.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.nud_NimDev.Maximum = New Decimal(New Integer() {maxTemp, 0, 0, 0})
+        Me.nud_NimDev.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         Me.nud_NimDev.Name = "nud_NimDev"
         Me.nud_NimDev.Size = New System.Drawing.Size(59, 38)
         Me.nud_NimDev.TabIndex = 221
@@ -1185,7 +1185,7 @@ Partial Class Main
         Me.isVetta50GSM.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.isVetta50GSM.Name = "isVetta50GSM"
         Me.isVetta50GSM.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.isVetta50GSM.Size = New System.Drawing.Size(maxLengthTelefWDiv, 14)
+        Me.isVetta50GSM.Size = New System.Drawing.Size(15, 14)
         Me.isVetta50GSM.TabIndex = 0
         Me.isVetta50GSM.UseVisualStyleBackColor = True
         '
@@ -1313,7 +1313,7 @@ Partial Class Main
         Me.yesInputRing.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.yesInputRing.Name = "yesInputRing"
         Me.yesInputRing.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.yesInputRing.Size = New System.Drawing.Size(maxLengthTelefWDiv, 14)
+        Me.yesInputRing.Size = New System.Drawing.Size(15, 14)
         Me.yesInputRing.TabIndex = 130
         Me.yesInputRing.UseVisualStyleBackColor = False
         '
@@ -1704,7 +1704,7 @@ Partial Class Main
         '
         Me.isThermosensor3.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.isThermosensor3.AutoSize = True
-        Me.isThermosensor3.Location = New System.Drawing.Point(474, maxLengthTelefWDiv)
+        Me.isThermosensor3.Location = New System.Drawing.Point(474, 15)
         Me.isThermosensor3.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.isThermosensor3.Name = "isThermosensor3"
         Me.isThermosensor3.Size = New System.Drawing.Size(70, 20)
@@ -1716,7 +1716,7 @@ Partial Class Main
         '
         Me.isThermosensor2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.isThermosensor2.AutoSize = True
-        Me.isThermosensor2.Location = New System.Drawing.Point(254, maxLengthTelefWDiv)
+        Me.isThermosensor2.Location = New System.Drawing.Point(254, 15)
         Me.isThermosensor2.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.isThermosensor2.Name = "isThermosensor2"
         Me.isThermosensor2.Size = New System.Drawing.Size(70, 20)
@@ -1728,7 +1728,7 @@ Partial Class Main
         '
         Me.isThermosensor1.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.isThermosensor1.AutoSize = True
-        Me.isThermosensor1.Location = New System.Drawing.Point(65, maxLengthTelefWDiv)
+        Me.isThermosensor1.Location = New System.Drawing.Point(65, 15)
         Me.isThermosensor1.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.isThermosensor1.Name = "isThermosensor1"
         Me.isThermosensor1.Size = New System.Drawing.Size(70, 20)
@@ -1829,7 +1829,7 @@ Partial Class Main
         Me.tbZone2TmprCtrlMax.Name = "tbZone2TmprCtrlMax"
         Me.tbZone2TmprCtrlMax.Orientation = System.Windows.Forms.Orientation.Vertical
         Me.tbZone2TmprCtrlMax.Size = New System.Drawing.Size(45, 400)
-        Me.tbZone2TmprCtrlMax.TabIndex = maxLenStr
+        Me.tbZone2TmprCtrlMax.TabIndex = 255
         Me.tbZone2TmprCtrlMax.TickStyle = System.Windows.Forms.TickStyle.Both
         '
         'tbZone2TmprCtrlMin
@@ -1876,7 +1876,7 @@ Partial Class Main
         'l_max3
         '
         Me.l_max3.AutoSize = True
-        Me.l_max3.Location = New System.Drawing.Point(maxTemp, 5)
+        Me.l_max3.Location = New System.Drawing.Point(99, 5)
         Me.l_max3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.l_max3.Name = "l_max3"
         Me.l_max3.Size = New System.Drawing.Size(33, 16)
@@ -2178,7 +2178,7 @@ Partial Class Main
         Me.Panel2.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(505, 251)
-        Me.Panel2.TabIndex = maxLengthTelefWDiv
+        Me.Panel2.TabIndex = 15
         '
         'Label17
         '
@@ -2236,7 +2236,7 @@ Partial Class Main
         Me.setTimeDevice.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.setTimeDevice.Name = "setTimeDevice"
         Me.setTimeDevice.Size = New System.Drawing.Size(126, 58)
-        Me.setTimeDevice.TabIndex = maxLengthTelefWDiv
+        Me.setTimeDevice.TabIndex = 15
         Me.setTimeDevice.Text = "Задать время прибора"
         Me.setTimeDevice.UseVisualStyleBackColor = True
         '

@@ -20,7 +20,6 @@ Partial Public Class Main
     ' Границы ползунков температуры
     Private Const maxTemp As Integer = 99
     Private Const minTemp As Integer = -99
-    Private Const maxLenStr As Integer = 255
 
     ' Число столбцов в строке текста конфигурации: основной вывод, ключи по зонам, брелки по зонам
     Private param8inStr As Integer = 7
