@@ -150,10 +150,10 @@ Partial Public Class Main
             For k = 1 To wndSAVEtxt.Size.Width \ 9 + 10 : wndSAVEtxt.AppendText("-") : Next
             wndSAVEtxt.AppendText(vbLf)
 
-            ' The condition is tested after the increment, so zones 1 to maxLengthTelefWDiv + 1
+            ' The condition is tested after the increment, so zones 1 to maxIndxZone + 1
             ' are printed.
             cntrI_Zone += 1
-        Loop While cntrI_Zone <= maxLengthTelefWDiv
+        Loop While cntrI_Zone <= maxIndxZone
         '...........................................
         cntrI_Det = 0
         ' собрать строку оповещателей всех зон
@@ -208,7 +208,7 @@ Partial Public Class Main
                     If cntrI_Det Mod param5inStr = 0 Then strKeyN = strKeyN + vbLf + Chr(9) + "  "
                 End If
                 t += 1
-            Loop While t <= maxLengthTelefWDiv
+            Loop While t <= maxIndxZone
             wndSAVEtxt.AppendText(strKeyN & vbLf)
             wndSAVEtxt.AppendText("   ")
             For u = 1 To wndSAVEtxt.Size.Width \ 10 : wndSAVEtxt.AppendText("-") : Next
@@ -239,7 +239,7 @@ Partial Public Class Main
                     If cntrI_Det Mod paramInStrKC = 0 Then strKeyN = strKeyN + vbLf + Chr(9) + "  "
                 End If
                 t += 1
-            Loop While t <= maxLengthTelefWDiv
+            Loop While t <= maxIndxZone
             wndSAVEtxt.AppendText(strKeyN & vbLf)
             wndSAVEtxt.AppendText("   ")
             For u = 1 To wndSAVEtxt.Size.Width \ 10 : wndSAVEtxt.AppendText("-") : Next

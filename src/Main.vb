@@ -15,8 +15,10 @@ Partial Public Class Main
 
     Private Const errorRead As String = "error"
 
-    ' Номер последней зоны (зоны 0..15) и последнего бита маски зон, он же длина номера телефона
+    ' Наибольшая длина номера телефона
     Private Const maxLengthTelefWDiv As Integer = 15
+    ' Индекс последней зоны (зоны 0..15) и последнего бита маски зон
+    Private Const maxIndxZone As Integer = 15
     ' Границы ползунков температуры
     Private Const maxTemp As Integer = 99
     Private Const minTemp As Integer = -99
@@ -32,7 +34,7 @@ Partial Public Class Main
         {"6", "Разбитие"}, {"7", "Сирена"}, {"8", "Брелок"}, {"9", "Кнопка"}}
 
     ' Текст смс (имя) каждой зоны, индекс = номер зоны - 1
-    Private listTEXTSMSmy(maxLengthTelefWDiv) As String
+    Private listTEXTSMSmy(maxIndxZone) As String
 
     Private configDateDevice As StructConfigDateDevice
 
