@@ -94,10 +94,10 @@ Partial Public Class Main
                         Next
                         wndSAVEtxt.AppendText(Chr(9))
                         cntrI_Det += 1
-                        ' The line breaks after every param8inStr entries and is indented under
+                        ' The line breaks after every paramInStr entries and is indented under
                         ' the first entry. The counter is reset before each list, so every list
                         ' counts its own rows.
-                        If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
+                        If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
                     End If
                 Next
             End If
@@ -118,7 +118,7 @@ Partial Public Class Main
                         Next
                         wndSAVEtxt.AppendText(Chr(9))
                         cntrI_Det += 1
-                        If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
+                        If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
                     End If
                 Next
             End If
@@ -140,7 +140,7 @@ Partial Public Class Main
                     Next
                     wndSAVEtxt.AppendText(Chr(9))
                     cntrI_Det += 1
-                    If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
+                    If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
                 End If
             Next
 
@@ -172,7 +172,7 @@ Partial Public Class Main
                     Next
                     wndSAVEtxt.AppendText(Chr(9))
                     cntrI_Det += 1
-                    If cntrI_Det Mod param8inStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + "  ")
+                    If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + "  ")
                 End If
             Next
         End If
@@ -203,9 +203,9 @@ Partial Public Class Main
                     For u = 1 To 16 - strKeyN.Length : strKeyN = strKeyN + " " : Next
                     strKeyN = strKeyN + Chr(9)
                     cntrI_Det += 1
-                    ' Key lines wrap after every param5inStr zones; cntrI_Det is reset after each
+                    ' Key lines wrap after every paramInStrKZ zones; cntrI_Det is reset after each
                     ' key.
-                    If cntrI_Det Mod param5inStr = 0 Then strKeyN = strKeyN + vbLf + Chr(9) + "  "
+                    If cntrI_Det Mod paramInStrKZ = 0 Then strKeyN = strKeyN + vbLf + Chr(9) + "  "
                 End If
                 t += 1
             Loop While t <= maxIndxZone
@@ -337,15 +337,15 @@ Partial Public Class Main
         Dim j As Integer = 0
         Dim tmpIndxRowGrid As Integer = 0
         Dim MaxLengthInMass As Integer = 10
-        Dim tmString As Integer = 0
+        Dim cntrPult As Integer = 0
 
         If (isReplace) Then
-            tmString = 0
-            If telForPult1.Text.Length > 0 Then tmString = tmString + 1
-            If telForPult2.Text.Length > 0 Then tmString = tmString + 1
+            cntrPult = 0
+            If telForPult1.Text.Length > 0 Then cntrPult = cntrPult + 1
+            If telForPult2.Text.Length > 0 Then cntrPult = cntrPult + 1
             ' In replace mode one fewer TEL entry is read for each pult field that already holds
             ' text; with both filled, 8 of the 10 entries are read.
-            MaxLengthInMass = MaxLengthInMass - tmString
+            MaxLengthInMass = MaxLengthInMass - cntrPult
         Else
             ' Outside replace mode the pult fields and the table are cleared, so only numbers from
             ' this configuration appear.

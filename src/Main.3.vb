@@ -319,12 +319,12 @@ Partial Public Class Main
 
     Private Sub setWindConf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles setWindConf.Click
         Using setting As New setColInRowConf()
-            setting.numColInRow_.Value = param8inStr
-            setting.numColInRowKZ.Value = param5inStr
+            setting.numColInRow_.Value = paramInStr
+            setting.numColInRowKZ.Value = paramInStrKZ
             setting.numColInRowKCZ.Value = paramInStrKC
             If setting.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Return
-            param8inStr = CInt(setting.numColInRow_.Value)
-            param5inStr = CInt(setting.numColInRowKZ.Value)
+            paramInStr = CInt(setting.numColInRow_.Value)
+            paramInStrKZ = CInt(setting.numColInRowKZ.Value)
             paramInStrKC = CInt(setting.numColInRowKCZ.Value)
         End Using
         ' Текст конфигурации перерисовывается, если она уже прочитана

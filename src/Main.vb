@@ -24,8 +24,8 @@ Partial Public Class Main
     Private Const minTemp As Integer = -99
 
     ' Число столбцов в строке текста конфигурации: основной вывод, ключи по зонам, брелки по зонам
-    Private param8inStr As Integer = 7
-    Private param5inStr As Integer = 19
+    Private paramInStr As Integer = 7
+    Private paramInStrKZ As Integer = 19
     Private paramInStrKC As Integer = 19
 
     ' Виды устройств: (код, печатное имя); строка = номер вида - 1
@@ -45,7 +45,7 @@ Partial Public Class Main
     ''' check result right after parsing.
     ''' </summary>
     Private Function ReadFileConf(ByVal pathToDisc As String, ByVal onlyCheckVerRev As Boolean) As Boolean
-        Dim RetTypeDevice As Integer
+        Dim lenNameParam As Integer
         Dim RetText, lineRead, nameSection, ParameterName, ParameterValue, ParameterName2, ParameterValue2 As String
         Dim lineNo As Integer = 0
         Dim lineNoDet As Integer = 0
@@ -57,12 +57,12 @@ Partial Public Class Main
         Dim lineNoLine As Integer = 0
         nameSection = ""
 
-        RetTypeDevice = 0
+        lenNameParam = 0
 
         Dim i As Integer
         Dim check As Boolean = True
 
-        Dim reply As Object = True
+        Dim resetNameZone As Boolean = True
 
         ' A path made only of spaces counts as empty.
         If Trim(pathToDisc) = "" Then
@@ -146,9 +146,8 @@ Partial Public Class Main
                             End If
 
                         Case "**** Конфигурация извещателей ****"
-                            ' Detectors, sirens and key fobs pass type 3 to the parser; TM keys
-                            ' pass 2.
-                            RetTypeDevice = 3
+                            ' The names DET, SIR and REM are three characters long; TM is two.
+                            lenNameParam = 3
                             lineRead = ioFile.ReadLine
                             If lineRead = Nothing Then Exit While
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
@@ -161,7 +160,7 @@ Partial Public Class Main
                                 ParameterName2 = ""
                                 ParameterValue2 = ""
                                 RetText = ""
-                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, RetTypeDevice, RetText)
+                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, lenNameParam, RetText)
                                 ParseLine_Val_Val(ParameterValue, ParameterName2, ParameterValue2)
 
                                 ' Only the first three characters of the name are passed. CType
@@ -172,7 +171,7 @@ Partial Public Class Main
                             End If
 
                         Case "**** Конфигурация оповещателей ****"
-                            RetTypeDevice = 3
+                            lenNameParam = 3
                             lineRead = ioFile.ReadLine
                             If lineRead = Nothing Then Exit While
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
@@ -185,7 +184,7 @@ Partial Public Class Main
                                 ParameterName2 = ""
                                 ParameterValue2 = ""
                                 RetText = ""
-                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, RetTypeDevice, RetText)
+                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, lenNameParam, RetText)
                                 ParseLine_Val_Val(ParameterValue, ParameterName2, ParameterValue2)
 
                                 If SaveReadParSirenInArr(Mid(ParameterName, 1, 3), ParameterName2, ParameterValue2, lineNoSir, CType(RetText, Integer)) <> 0 Then
@@ -193,7 +192,7 @@ Partial Public Class Main
                             End If
 
                         Case "**** Конфигурация брелков ****"
-                            RetTypeDevice = 3
+                            lenNameParam = 3
                             lineRead = ioFile.ReadLine
                             If lineRead = Nothing Then Exit While
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
@@ -206,7 +205,7 @@ Partial Public Class Main
                                 ParameterName2 = ""
                                 ParameterValue2 = ""
                                 RetText = ""
-                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, RetTypeDevice, RetText)
+                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, lenNameParam, RetText)
                                 ParseLine_Val_Val(ParameterValue, ParameterName2, ParameterValue2)
 
                                 If SaveReadParKeychainInArr(Mid(ParameterName, 1, 3), ParameterName2, ParameterValue2, lineNoKeyChain, CType(RetText, Integer)) <> 0 Then
@@ -214,7 +213,7 @@ Partial Public Class Main
                             End If
 
                         Case "**** Конфигурация ключей ТМ ****"
-                            RetTypeDevice = 2
+                            lenNameParam = 2
                             lineRead = ioFile.ReadLine
                             If lineRead = Nothing Then Exit While
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
@@ -227,21 +226,21 @@ Partial Public Class Main
                                 ParameterName2 = ""
                                 ParameterValue2 = ""
                                 RetText = ""
-                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, RetTypeDevice, RetText)
+                                ParseReadLineDetSirRem(Trim(lineRead), ParameterName, ParameterValue, lenNameParam, RetText)
                                 ParseLine_Val_Val(ParameterValue, ParameterName2, ParameterValue2)
 
                                 ' Keys pass only the first two characters of the name.
                                 SaveReadParKeyInArr(Mid(ParameterName, 1, 2), ParameterName2, ParameterValue2, lineNoKey, CType(RetText, Integer))
                             End If
                         Case "**** Конфигурация имен зон ****"
-                            ' reply starts True, so every textSms is set to "0" once, on the first
-                            ' entry to the zone names section. Zones the file does not list keep
-                            ' "0", and a repeated section does not reset them.
-                            If reply Then 'обнулим массив
+                            ' resetNameZone starts True, so every textSms is set to "0" once, on
+                            ' the first entry to the zone names section. Zones the file does not
+                            ' list keep "0", and a repeated section does not reset them.
+                            If resetNameZone Then 'обнулим массив
                                 For i = 0 To configDateDevice.sectionConfNameZone.Length - 1
                                     configDateDevice.sectionConfNameZone(i).textSms = "0"
                                 Next
-                                reply = False
+                                resetNameZone = False
                             End If
                             lineRead = ioFile.ReadLine
                             If lineRead = Nothing Then Exit While
