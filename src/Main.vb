@@ -47,14 +47,10 @@ Partial Public Class Main
     Private Function ReadFileConf(ByVal pathToDisc As String, ByVal onlyCheckVerRev As Boolean) As Boolean
         Dim lenNameParam As Integer
         Dim RetText, lineRead, nameSection, ParameterName, ParameterValue, ParameterName2, ParameterValue2 As String
-        Dim lineNo As Integer = 0
         Dim lineNoDet As Integer = 0
         Dim lineNoSir As Integer = 0
         Dim lineNoKeyChain As Integer = 0
         Dim lineNoKey As Integer = 0
-        Dim lineNoPK As Integer = 0
-        Dim lineNoGSM As Integer = 0
-        Dim lineNoLine As Integer = 0
         nameSection = ""
 
         lenNameParam = 0
@@ -84,7 +80,6 @@ Partial Public Class Main
                 ' header leaves through Exit Function, which returns False.
                 While True
                     lineRead = ioFile.ReadLine
-                    lineNo = lineNo + 1
                     If lineRead Is Nothing Then
                         MsgBox(" Внимание! Неверный формат входного файла!", MsgBoxStyle.Exclamation, "")
                         Exit Function
@@ -116,8 +111,6 @@ Partial Public Class Main
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
                                 nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
-                                lineNo = lineNo + 1
-                                lineNoGSM = lineNoGSM + 1
                                 ParameterName = ""
                                 ParameterValue = ""
 
@@ -134,8 +127,6 @@ Partial Public Class Main
                             If (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
                                 nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
-                                lineNo = lineNo + 1
-                                lineNoPK = lineNoPK + 1
                                 ParameterName = ""
                                 ParameterValue = ""
 
@@ -153,7 +144,6 @@ Partial Public Class Main
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
                                 nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
-                                lineNo = lineNo + 1
                                 lineNoDet = lineNoDet + 1
                                 ParameterName = ""
                                 ParameterValue = ""
@@ -177,7 +167,6 @@ Partial Public Class Main
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
                                 nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
-                                lineNo = lineNo + 1
                                 lineNoSir = lineNoSir + 1
                                 ParameterName = ""
                                 ParameterValue = ""
@@ -198,7 +187,6 @@ Partial Public Class Main
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
                                 nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
-                                lineNo = lineNo + 1
                                 lineNoKeyChain = lineNoKeyChain + 1
                                 ParameterName = ""
                                 ParameterValue = ""
@@ -219,7 +207,6 @@ Partial Public Class Main
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация имен зон ****") Then
                                 nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
-                                lineNo = lineNo + 1
                                 lineNoKey = lineNoKey + 1
                                 ParameterName = ""
                                 ParameterValue = ""
@@ -247,8 +234,6 @@ Partial Public Class Main
                             If (Trim(lineRead) = "**** Конфигурация приемно-контрольного прибора ****") Or (Trim(lineRead) = "**** Конфигурация GSM модуля ****") Or (Trim(lineRead) = "**** Конфигурация извещателей ****") Or (Trim(lineRead) = "**** Конфигурация оповещателей ****") Or (Trim(lineRead) = "**** Конфигурация брелков ****") Or (Trim(lineRead) = "**** Конфигурация ключей ТМ ****") Then
                                 nameSection = Trim(lineRead)
                             Else 'штатный случай - в заголовке определяется "приемно-контрольный прибор", "извещатель" и т.д.
-                                lineNo = lineNo + 1
-                                lineNoLine = lineNoLine + 1
                                 ParameterName = ""
                                 ParameterValue = ""
                                 ParseReadLine(Trim(lineRead), ParameterName, ParameterValue)
