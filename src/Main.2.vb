@@ -47,12 +47,12 @@ Partial Public Class Main
         Dim cntrI_Det As Integer = 0
 
         ' собрать строку извещателей всех зон
-        Dim strDet_ZoneN, strDetN As String
+        Dim strDetN As String
         ' счетчик
         Dim cntrI As Integer = 0
         Dim k As Integer = 0
         ' собрать строку брелоков всех зон
-        Dim strKeychain_ZoneN, strKeychainN As String
+        Dim strKeychainN As String
         'счетчик
         Dim q As Integer = 0
         Dim s As Integer = 0
@@ -78,10 +78,9 @@ Partial Public Class Main
             wndSAVEtxt.AppendText(": " & vbLf)
             '............................................
             ' Извещатели
-            strDet_ZoneN = ""
             cntrI_Det = 0
             If Not configDateDevice.sectionDetect Is Nothing Then
-                wndSAVEtxt.AppendText(Chr(9) & "  " & "Извещатели: ")
+                wndSAVEtxt.AppendText(vbTab & "  " & "Извещатели: ")
                 For cntrI = 0 To configDateDevice.sectionDetect.GetUpperBound(0)
                     If cntrI_Zone + 1 = configDateDevice.sectionDetect(cntrI).numZone Then
                         ' detName is 1-based and picks the codeSourceSensor row whose column 1 is
@@ -92,21 +91,20 @@ Partial Public Class Main
                         For k = 1 To 16 - strDetN.Length
                             wndSAVEtxt.AppendText(" ")
                         Next
-                        wndSAVEtxt.AppendText(Chr(9))
+                        wndSAVEtxt.AppendText(vbTab)
                         cntrI_Det += 1
                         ' The line breaks after every paramInStr entries and is indented under
                         ' the first entry. The counter is reset before each list, so every list
                         ' counts its own rows.
-                        If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
+                        If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + vbTab + vbTab + vbTab + "  ")
                     End If
                 Next
             End If
 
             ' Брелки
             cntrI_Det = 0
-            strKeychain_ZoneN = ""
             If Not configDateDevice.sectionKeychain Is Nothing Then
-                wndSAVEtxt.AppendText(vbLf + Chr(9) + "  " & "Брелки:     ")
+                wndSAVEtxt.AppendText(vbLf + vbTab + "  " & "Брелки:     ")
                 For cntrI = 0 To configDateDevice.sectionKeychain.GetUpperBound(0)
                     ' исключаем конфликт с нумерацией наименования зоны
                     If ((1 << cntrI_Zone) And System.Convert.ToInt16(configDateDevice.sectionKeychain(cntrI).maskZon1_16, 16)) <> 0 Then
@@ -116,9 +114,9 @@ Partial Public Class Main
                         For k = 1 To 16 - strKeychainN.Length
                             wndSAVEtxt.AppendText(" ")
                         Next
-                        wndSAVEtxt.AppendText(Chr(9))
+                        wndSAVEtxt.AppendText(vbTab)
                         cntrI_Det += 1
-                        If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
+                        If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + vbTab + vbTab + vbTab + "  ")
                     End If
                 Next
             End If
@@ -127,7 +125,7 @@ Partial Public Class Main
             cntrI_Det = 0
             strKeyI_ZoneN = ""
             If configDateDevice.sectionKey.GetUpperBound(0) >= 0 Then
-                wndSAVEtxt.AppendText(vbLf + Chr(9) + "  " & "Ключи: " & Chr(9) + "  ")
+                wndSAVEtxt.AppendText(vbLf + vbTab + "  " & "Ключи: " & vbTab + "  ")
             End If
             For cntrI = 0 To configDateDevice.sectionKey.GetUpperBound(0)
                 ' исключаем конфликт с нумерацией наименования зоны
@@ -138,9 +136,9 @@ Partial Public Class Main
                     For k = 1 To 16 - strKeyI_ZoneN.Length
                         wndSAVEtxt.AppendText(" ")
                     Next
-                    wndSAVEtxt.AppendText(Chr(9))
+                    wndSAVEtxt.AppendText(vbTab)
                     cntrI_Det += 1
-                    If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + Chr(9) + Chr(9) + "  ")
+                    If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + vbTab + vbTab + vbTab + "  ")
                 End If
             Next
 
@@ -161,7 +159,7 @@ Partial Public Class Main
         ' Зона оповещения №17
         If Not configDateDevice.sectionSir Is Nothing Then
             wndSAVEtxt.AppendText("Зона оповещения (№17): " & vbLf)
-            wndSAVEtxt.AppendText(Chr(9) + "  ")
+            wndSAVEtxt.AppendText(vbTab + "  ")
             For s = 0 To configDateDevice.sectionSir.GetUpperBound(0)
                 ' Only sirens assigned to zone 17, the warning zone, are listed.
                 If configDateDevice.sectionSir(s).numZone = 17 Then
@@ -170,9 +168,9 @@ Partial Public Class Main
                     For q = 1 To 16 - strSirenN.Length
                         wndSAVEtxt.AppendText(" ")
                     Next
-                    wndSAVEtxt.AppendText(Chr(9))
+                    wndSAVEtxt.AppendText(vbTab)
                     cntrI_Det += 1
-                    If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + Chr(9) + "  ")
+                    If cntrI_Det Mod paramInStr = 0 Then wndSAVEtxt.AppendText(vbLf + vbTab + "  ")
                 End If
             Next
         End If
@@ -186,12 +184,11 @@ Partial Public Class Main
         Dim strKeyN As String = ""
         ' ключи по зонам
         If configDateDevice.sectionKey.GetUpperBound(0) >= 0 Then
-            wndSAVEtxt.AppendText(vbLf + Chr(9) + "  " & "Ключи по зонам: " + vbLf + vbLf)
+            wndSAVEtxt.AppendText(vbLf + vbTab + "  " & "Ключи по зонам: " + vbLf + vbLf)
         End If
         ' счетчик ключей
         For s = 0 To configDateDevice.sectionKey.GetUpperBound(0)
-            strKeyN = ""
-            strKeyN = Chr(9) + "  " & "Ключ №" & configDateDevice.sectionKey(s).numKey & " " & configDateDevice.sectionKey(s).keyID & " : "
+            strKeyN = vbTab + "  " & "Ключ №" & configDateDevice.sectionKey(s).numKey & " " & configDateDevice.sectionKey(s).keyID & " : "
             ' счетчик зон в маске ключа
             t = 0
             Do
@@ -201,11 +198,11 @@ Partial Public Class Main
                     strKeyN = strKeyN + "№" & t + 1
                     ' заполним пустое пространство пробелами для ровной печати таблицы неодинаковых сообщений в строках
                     For u = 1 To 16 - strKeyN.Length : strKeyN = strKeyN + " " : Next
-                    strKeyN = strKeyN + Chr(9)
+                    strKeyN = strKeyN + vbTab
                     cntrI_Det += 1
                     ' Key lines wrap after every paramInStrKZ zones; cntrI_Det is reset after each
                     ' key.
-                    If cntrI_Det Mod paramInStrKZ = 0 Then strKeyN = strKeyN + vbLf + Chr(9) + "  "
+                    If cntrI_Det Mod paramInStrKZ = 0 Then strKeyN = strKeyN + vbLf + vbTab + "  "
                 End If
                 t += 1
             Loop While t <= maxIndxZone
@@ -220,12 +217,11 @@ Partial Public Class Main
         cntrI_Det = 0
         '  брелки по зонам
         If configDateDevice.sectionKeychain.GetUpperBound(0) >= 0 Then
-            wndSAVEtxt.AppendText(vbLf + Chr(9) + "  " & "Брелки по зонам: " + vbLf + vbLf)
+            wndSAVEtxt.AppendText(vbLf + vbTab + "  " & "Брелки по зонам: " + vbLf + vbLf)
         End If
         ' счетчик брелков
         For s = 0 To configDateDevice.sectionKeychain.GetUpperBound(0)
-            strKeyN = ""
-            strKeyN = Chr(9) + "  " + codeSourceSensor(configDateDevice.sectionKeychain(s).keychainName - 1, 1) + " №" + configDateDevice.sectionKeychain(s).numKeychain + " : "
+            strKeyN = vbTab + "  " + codeSourceSensor(configDateDevice.sectionKeychain(s).keychainName - 1, 1) + " №" + configDateDevice.sectionKeychain(s).numKeychain + " : "
             ' счетчик зон в маске брелка
             t = 0
             Do
@@ -233,10 +229,10 @@ Partial Public Class Main
                     strKeyN = strKeyN & "№" & t + 1
                     ' заполним пустое пространство пробелами для ровной печати таблицы неодинаковых сообщений в строках
                     For u = 1 To 16 - strKeyN.Length : strKeyN = strKeyN + " " : Next
-                    strKeyN = strKeyN + Chr(9)
+                    strKeyN = strKeyN + vbTab
                     cntrI_Det += 1
                     ' Keychain lines wrap after paramInStrKC zones.
-                    If cntrI_Det Mod paramInStrKC = 0 Then strKeyN = strKeyN + vbLf + Chr(9) + "  "
+                    If cntrI_Det Mod paramInStrKC = 0 Then strKeyN = strKeyN + vbLf + vbTab + "  "
                 End If
                 t += 1
             Loop While t <= maxIndxZone
@@ -264,7 +260,7 @@ Partial Public Class Main
                     listTEXTSMSmy(configDateDevice.sectionConfNameZone(cnrZ - 1).numZone - 1) = configDateDevice.sectionConfNameZone(cnrZ - 1).textSms
                 Next
             Catch e As Exception
-                MsgBox(" Внимание! Некорректный номер зоны или текст СМС!!!", + MsgBoxStyle.Exclamation)
+                MsgBox(" Внимание! Некорректный номер зоны или текст СМС!!!", MsgBoxStyle.Exclamation)
                 ' On failure the SMS text box is left as it was and False is returned. With no
                 ' entries nothing changes and True is returned.
                 Return False
@@ -276,7 +272,6 @@ Partial Public Class Main
     End Function
 
     Private Function Show_CtrlTemp() As Boolean
-        Dim cnrZ As Integer = 0
         limMinTemp1.Text = configDateDevice.sectionGSM.u1.thermMin
         limMaxTemp1.Text = configDateDevice.sectionGSM.u1.thermMax
         ' TrackBar.Value throws when the value lies outside Minimum..Maximum. Nothing here catches
@@ -432,7 +427,7 @@ Partial Public Class Main
                 tableTel_GrpEvents(1, i - 1).Value = i
             Next
         Catch e As Exception
-            MsgBox(" Внимание! Некорректный телефон или параметр дозвона!!!", + MsgBoxStyle.Exclamation)
+            MsgBox(" Внимание! Некорректный телефон или параметр дозвона!!!", MsgBoxStyle.Exclamation)
             Return False
         End Try
 
@@ -519,7 +514,7 @@ Partial Public Class Main
 
             Case Else
                 ' Unknown names return -1 after the warning; known names return 0.
-                MsgBox(" Внимание! Параметр " + nameParam + " секции PK, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+                MsgBox(" Внимание! Параметр " + nameParam + " секции PK, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", MsgBoxStyle.Exclamation)
                 Return -1
         End Select
         Return 0
@@ -540,7 +535,7 @@ Partial Public Class Main
                 configDateDevice.sectionDetect(countParam - 1).numDET = CStr(numParam)
 
             Case Else
-                MsgBox(" Внимание! Параметр " + nameParam + " секции PK, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+                MsgBox(" Внимание! Параметр " + nameParam + " секции PK, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", MsgBoxStyle.Exclamation)
                 Return -1
         End Select
         Return 0
@@ -583,7 +578,7 @@ Partial Public Class Main
                     Case "U3" : configDateDevice.sectionGSM.u3 = zone
                 End Select
             Case Else
-                MsgBox(" Внимание! Параметр " + nameParam + " секции GSM, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+                MsgBox(" Внимание! Параметр " + nameParam + " секции GSM, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", MsgBoxStyle.Exclamation)
                 Return -1
         End Select
         Return 0
@@ -600,7 +595,7 @@ Partial Public Class Main
                 configDateDevice.sectionSir(countParam - 1).numSIR = CStr(numParam)
 
             Case Else
-                MsgBox(" Внимание! Параметр " + nameParam + " секции оповещателей, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+                MsgBox(" Внимание! Параметр " + nameParam + " секции оповещателей, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", MsgBoxStyle.Exclamation)
                 Return -1
         End Select
         Return 0
@@ -617,7 +612,7 @@ Partial Public Class Main
                 configDateDevice.sectionKeychain(countParam - 1).numKeychain = CStr(numParam)
 
             Case Else
-                MsgBox(" Внимание! Параметр " + nameParam + " секции брелков, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+                MsgBox(" Внимание! Параметр " + nameParam + " секции брелков, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", MsgBoxStyle.Exclamation)
                 Return -1
         End Select
         Return 0
@@ -634,7 +629,7 @@ Partial Public Class Main
                 configDateDevice.sectionKey(countParam - 1).numKey = CStr(numParam)
 
             Case Else
-                MsgBox(" Внимание! Параметр " + nameParam + " секции ключей ТМ, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+                MsgBox(" Внимание! Параметр " + nameParam + " секции ключей ТМ, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", MsgBoxStyle.Exclamation)
                 Return -1
         End Select
         Return 0
@@ -650,7 +645,7 @@ Partial Public Class Main
                 End If
             Next
         End If
-        MsgBox(" Внимание! Параметр " + nameParam + " секции имен зон, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", + MsgBoxStyle.Exclamation)
+        MsgBox(" Внимание! Параметр " + nameParam + " секции имен зон, не является зарегистрированным, описание его отсутствует в конфигурационном файле!!!", MsgBoxStyle.Exclamation)
         Return -1
     End Function
 
