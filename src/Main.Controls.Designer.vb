@@ -181,4 +181,5 @@ Partial Class Main
     Friend WithEvents ProlongationTelCall As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents numZone As System.Windows.Forms.DataGridViewComboBoxColumn
     Friend WithEvents abonent As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents onPult As System.Windows.Forms.DataGridViewCheckBoxColumn
 End Class

@@ -11,8 +11,6 @@ Imports System.Deployment.Application
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents onPult As System.Windows.Forms.DataGridViewCheckBoxColumn
-
     Private Const errorRead As String = "error"
 
     ' Наибольшая длина номера телефона
